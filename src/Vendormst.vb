@@ -1,0 +1,35 @@
+Public Class vendormst
+
+    Private Sub TblvendormstBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblvendormstBindingNavigatorSaveItem.Click
+        ' Validate and EndEdit commit the current row's pending edits to the dataset; otherwise
+        ' UpdateAll misses them.
+        Me.Validate()
+        Me.TblvendormstBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.Ds_vendormst)
+
+    End Sub
+
+    Private Sub vendormst_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.TblflagmstTableAdapter.Fill(Me.Dsflagmst.tblflagmst)
+        Try
+            Me.TblvendormstTableAdapter.Fill(Me.Ds_vendormst.tblvendormst, CDec(mainfrm.loccode))
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' Filling only a blank branch code stamps new rows from Add new without overwriting loaded
+        ' records.
+        If LoccodeTextBox.Text = "" Then
+            LoccodeTextBox.Text = mainfrm.loccode
+            CompanycodeTextBox.Text = mainfrm.companycode
+        End If
+
+    End Sub
+End Class

@@ -1,0 +1,124 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class findstockitem
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.dg = New System.Windows.Forms.DataGridView
+        Me.icocol = New System.Windows.Forms.DataGridViewImageColumn
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.DataGridViewImageColumn1 = New System.Windows.Forms.DataGridViewImageColumn
+        Me.hdr = New System.Windows.Forms.PictureBox
+        Me.GroupBox1.SuspendLayout()
+        CType(Me.dg, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.hdr, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.dg)
+        Me.GroupBox1.Location = New System.Drawing.Point(12, 136)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(1149, 424)
+        Me.GroupBox1.TabIndex = 1
+        Me.GroupBox1.TabStop = False
+        '
+        'dg
+        '
+        Me.dg.AllowUserToAddRows = False
+        Me.dg.AllowUserToDeleteRows = False
+        Me.dg.AllowUserToResizeColumns = False
+        Me.dg.AllowUserToResizeRows = False
+        Me.dg.BackgroundColor = System.Drawing.Color.White
+        Me.dg.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.dg.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dg.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.icocol})
+        Me.dg.Location = New System.Drawing.Point(6, 19)
+        Me.dg.Name = "dg"
+        Me.dg.RowTemplate.Height = 42
+        Me.dg.RowTemplate.ReadOnly = True
+        Me.dg.Size = New System.Drawing.Size(1143, 342)
+        Me.dg.TabIndex = 0
+        '
+        'icocol
+        '
+        Me.icocol.HeaderText = ""
+        Me.icocol.Image = My.Resources.Resources.tabs_48
+        Me.icocol.Name = "icocol"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(102, 37)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(309, 19)
+        Me.Label1.TabIndex = 2
+        Me.Label1.Text = "Press F10 to select the Stock Item and exit"
+        '
+        'Timer1
+        '
+        Me.Timer1.Enabled = True
+        Me.Timer1.Interval = 1000
+        '
+        'DataGridViewImageColumn1
+        '
+        Me.DataGridViewImageColumn1.HeaderText = ""
+        Me.DataGridViewImageColumn1.Image = My.Resources.Resources.tabs_48
+        Me.DataGridViewImageColumn1.Name = "DataGridViewImageColumn1"
+        '
+        'hdr
+        '
+        Me.hdr.BackgroundImage = My.Resources.Resources.TABHEADER
+        Me.hdr.Image = My.Resources.Resources.TABHEADER
+        Me.hdr.Location = New System.Drawing.Point(0, -4)
+        Me.hdr.Name = "hdr"
+        Me.hdr.Size = New System.Drawing.Size(897, 121)
+        Me.hdr.TabIndex = 0
+        Me.hdr.TabStop = False
+        '
+        'findstockitems
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(1173, 654)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.hdr)
+        Me.KeyPreview = True
+        Me.Name = "findstockitems"
+        Me.Text = "Find Stock Items"
+        Me.GroupBox1.ResumeLayout(False)
+        CType(Me.dg, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.hdr, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents hdr As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents dg As System.Windows.Forms.DataGridView
+    Friend WithEvents icocol As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents DataGridViewImageColumn1 As System.Windows.Forms.DataGridViewImageColumn
+End Class

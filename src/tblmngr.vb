@@ -1,0 +1,53 @@
+Imports System.Data.SqlClient
+
+Public Class tblmngr
+
+    Private Sub tblmngr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Lookup lists load first so the Flag and loccode combo boxes can match the values of the
+        ' bound rows.
+        Me.TblflagmstTableAdapter.Fill(Me.Dsflagmst.tblflagmst)
+        Me.TbllocmstTableAdapter.Fill(Me.Dslocmst.tbllocmst, mainfrm.loccode)
+        Me.TblloctblmstTableAdapter.Fill(Me.Ds_tablconfig.tblloctblmst, mainfrm.loccode)
+        ' ClearBeforeFill is True, so this refill replaces the rows instead of doubling them.
+        Me.TblloctblmstTableAdapter.Fill(Me.Ds_tablconfig.tblloctblmst, mainfrm.loccode)
+
+    End Sub
+
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Me.TblloctblmstTableAdapter.Update(Me.Ds_tablconfig.tblloctblmst)
+
+    End Sub
+
+
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.TblloctblmstBindingSource.AddNew()
+
+    End Sub
+
+    Private Sub TblloctblmstBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblloctblmstBindingNavigatorSaveItem.Click
+        ' Validate and EndEdit commit the value still being edited into the current row; without
+        ' them UpdateAll misses the last change.
+        Me.Validate()
+        Me.TblloctblmstBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.Ds_tablconfig)
+
+    End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+
+    End Sub
+
+    Private Sub tblmngr_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Validated
+
+    End Sub
+
+    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+End Class
