@@ -48,4 +48,12 @@ Public Class chklic
             Return False
         End If
     End Function
+
+    ''' <summary>
+    ''' The text of cherry.lic in the working folder, or "" when there is none.
+    ''' </summary>
+    Public Function readlic_file() As String
+        If Not System.IO.File.Exists("cherry.lic") Then Return ""
+        Return System.IO.File.ReadAllText("cherry.lic")
+    End Function
 End Class

@@ -28,10 +28,10 @@ Partial Class tblmngr
         Dim FlagLabel As System.Windows.Forms.Label
         Dim LoccodeLabel As System.Windows.Forms.Label
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(tblmngr))
-        Me.Ds_tablconfig = New RESTAURANT_MANAGER.ds_tablconfig()
+        Me.Ds_tablconfig = New RESTAURANT_MANAGER.rmsDataSet1tblconfig()
         Me.TblloctblmstBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.TblloctblmstTableAdapter = New RESTAURANT_MANAGER.ds_tablconfigTableAdapters.tblloctblmstTableAdapter()
-        Me.TableAdapterManager = New RESTAURANT_MANAGER.ds_tablconfigTableAdapters.TableAdapterManager()
+        Me.TblloctblmstTableAdapter = New RESTAURANT_MANAGER.rmsDataSet1tblconfigTableAdapters.tblloctblmstTableAdapter()
+        Me.TableAdapterManager = New RESTAURANT_MANAGER.rmsDataSet1tblconfigTableAdapters.TableAdapterManager()
         Me.TblloctblmstBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
@@ -129,7 +129,7 @@ Partial Class tblmngr
         '
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager.tblloctblmstTableAdapter = Me.TblloctblmstTableAdapter
-        Me.TableAdapterManager.UpdateOrder = RESTAURANT_MANAGER.ds_tablconfigTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager.UpdateOrder = RESTAURANT_MANAGER.rmsDataSet1tblconfigTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'TblloctblmstBindingNavigator
         '
@@ -367,10 +367,10 @@ Partial Class tblmngr
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Ds_tablconfig As RESTAURANT_MANAGER.ds_tablconfig
+    Friend WithEvents Ds_tablconfig As RESTAURANT_MANAGER.rmsDataSet1tblconfig
     Friend WithEvents TblloctblmstBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TblloctblmstTableAdapter As RESTAURANT_MANAGER.ds_tablconfigTableAdapters.tblloctblmstTableAdapter
-    Friend WithEvents TableAdapterManager As RESTAURANT_MANAGER.ds_tablconfigTableAdapters.TableAdapterManager
+    Friend WithEvents TblloctblmstTableAdapter As RESTAURANT_MANAGER.rmsDataSet1tblconfigTableAdapters.tblloctblmstTableAdapter
+    Friend WithEvents TableAdapterManager As RESTAURANT_MANAGER.rmsDataSet1tblconfigTableAdapters.TableAdapterManager
     Friend WithEvents TblloctblmstBindingNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel

@@ -137,7 +137,7 @@ Namespace rmsDataSet1TableAdapters
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
             Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[tblstockitemmst] WHERE (([Itemcode] = @Original_Itemcode) AND"& _ 
-                " ((@IsNull_Itemname = 1 AND [Itemname] IS NULL) OR ([Itemname] = @Original_Items"& _ 
+                " ((@IsNull_Itemname = 1 AND [Itemname] IS NULL) OR ([Itemname] = @Original_Item"& _ 
                 "name)) AND ((@IsNull_Flag = 1 AND [Flag] IS NULL) OR ([Flag] = @Original_Flag)) "& _ 
                 "AND ((@IsNull_Mininvlevel = 1 AND [Mininvlevel] IS NULL) OR ([Mininvlevel] = @Or"& _ 
                 "iginal_Mininvlevel)) AND ((@IsNull_UOM = 1 AND [UOM] IS NULL) OR ([UOM] = @Origi"& _ 
