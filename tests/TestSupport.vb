@@ -1,0 +1,84 @@
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+' The tests run one at a time: the forms share the database and Application.OpenForms.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Test support: runs a test's forms on a thread of their own, behind the licence check with the
+''' session that the login fills (the seeded company, location and super user of db/schema.sql),
+''' and answers the modal dialogs that the program opens, keeping their messages.
+''' </summary>
+Module TestSupport
+    Public Messages As New List(Of String)
+    Public Answer As DialogResult = DialogResult.OK
+
+    Public ReadOnly Property Main As mainfrm
+        Get
+            Return RESTAURANT_MANAGER.My.MyProject.Forms.mainfrm
+        End Get
+    End Property
+
+    Public Sub RunUi(ByVal body As Action)
+        Dim failure As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Messages.Clear()
+                                Answer = DialogResult.OK
+                                Main.companycode = "1"
+                                Main.loccode = "1"
+                                Main.userid = 1
+                                Main.username = "admin"
+                                Main.userpower = "200"
+                                Dim closer As New System.Windows.Forms.Timer With {.Interval = 50}
+                                AddHandler closer.Tick, AddressOf AnswerDialogs
+                                closer.Start()
+                                Try
+                                    body()
+                                Catch ex As Exception
+                                    failure = ex
+                                Finally
+                                    closer.Stop()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        f.Dispose()
+                                    Next
+                                End Try
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        t.Join()
+        If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>Shows a form and lets it load.</summary>
+    Public Function Open(Of T As Form)(ByVal frm As T) As T
+        frm.Show()
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    ''' <summary>The MDI child of the given type that a mainfrm menu entry opened.</summary>
+    Public Function Child(Of T As Form)() As T
+        Application.DoEvents()
+        Return Main.MdiChildren.OfType(Of T)().Last()
+    End Function
+
+    ''' <summary>Rows of a query without values (filter them with DataTable.Select).</summary>
+    Public Function Query(ByVal sql As String) As DataTable
+        Return New rmdb().fillgrid(sql)
+    End Function
+
+    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Modal OrElse f.Tag Is "answered" Then Continue For
+            f.Tag = "answered"
+            If TypeOf f Is GnMsgok Then
+                Messages.Add(CType(f, GnMsgok).status)
+            Else
+                Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+            End If
+            f.DialogResult = Answer
+        Next
+    End Sub
+End Module
