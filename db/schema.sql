@@ -409,6 +409,7 @@ FROM tblordermst o LEFT JOIN tblcustomermst c ON c.CUSTOMERID = o.customerID
 LEFT JOIN tblloctblmst t ON t.tblid = o.tblid
 WHERE o.Billed = 1;
 
+-- every order: the bill (printBill) reads it by BillNo, the delivery challan (frmchallan) by OrderNo
 CREATE VIEW vw_billprinting AS
 SELECT c.CUSTOMERID, c.CustomerName, c.Daddressline1, c.Daddressline2, c.Daddressline3, c.Dcity, c.Ddistrict, c.Dstate,
  c.Ph1, c.ph2, c.ph3, c.ph4, c.ph5, o.OrderNo, o.BillNo, o.Billdt, o.delcharges, o.Excharges, o.GrandTotal, o.Billed,
@@ -422,8 +423,7 @@ LEFT JOIN tblcustomermst c ON c.CUSTOMERID = o.customerID
 LEFT JOIN tbllocmst l ON l.Loccode = o.LOCCODE
 LEFT JOIN tblcompanymst m ON m.companyCode = o.COMPANYCODE
 LEFT JOIN tblflagmst f ON f.FlagID = o.Flag
-LEFT JOIN tblloctblmst t ON t.tblid = o.tblid
-WHERE o.Billed = 1;
+LEFT JOIN tblloctblmst t ON t.tblid = o.tblid;
 
 CREATE VIEW vw_Billedproducts AS
 SELECT o.BillNo, p.ProductName, d.Qty, d.Rate, d.discount, d.taxrate, d.amount

@@ -154,7 +154,7 @@ Public Class FRMPRODUCT
         Dim ds As DataSet = SqlHelper.ExecuteDataset(dob.getConnection, CommandType.Text, "Select * from  tblproductmst where productcode=@productcode", New SqlParameter("@productcode", producteditkey))
         txtproductname.Text = ds.Tables(0).Rows(0)("productname")
         txtrate.Text = ds.Tables(0).Rows(0)("Rate")
-        cmbtaxcode.Text = ds.Tables(0).Rows(0)("Taxcode")
+        cmbtaxcode.SelectedValue = CLng(ds.Tables(0).Rows(0)("Taxcode"))
         If CStr(ds.Tables(0).Rows(0)("Flag")) = "0" Then
             rbA.Checked = True
         Else

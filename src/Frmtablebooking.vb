@@ -132,7 +132,7 @@ Public Class Frmtablebooking
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Process.Start does not wait for the batch file to finish.
-        System.Diagnostics.Process.Start("d:\inv.bat")
+        System.Diagnostics.Process.Start(Application.StartupPath & "\inv.bat")
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -597,14 +597,14 @@ Public Class frmorder
             cmbsupplier.Text = SqlHelper.ExecuteScalar(obj.getConnection, CommandType.Text, "Select suppliername from tblsuppliermst where supplierid='" + CStr(dt.Rows(0)("supplierid")) + "'")
             Dim ord_Type As String
             ord_Type = dt.Rows(0)("ordertype")
-            If ord_Type = "1 " Then
+            If ord_Type = "1" Then
                 hd.Checked = True
             ElseIf ord_Type = "2" Then
                 cs.Checked = True
             End If
             Dim paymode As String
             paymode = dt.Rows(0)("paymode")
-            If paymode = "1 " Then
+            If paymode = "1" Then
                 rbcash.Checked = True
             ElseIf paymode = "2" Then
                 rbcard.Checked = True

@@ -124,8 +124,8 @@ Public Class ReportTests
                   Dim p = NewProduct(9)
                   Dim cancelled = Order({New Object() {p, 1, 9}})
                   Call New rmdb().cancelinvoice(New product With {.seed = CLng(cancelled("BillNo"))}, New rm With {.userid = 1})
-                  Dim open = Order({New Object() {p, 1, 9}}, billed:="0")
-                  Assert.True(IsDBNull(open("BillNo")))
+                  Dim unbilled = Order({New Object() {p, 1, 9}}, billed:="0")
+                  Assert.True(IsDBNull(unbilled("BillNo")))
                   Dim other = Order({New Object() {p, 1, 9}}, loc:="2")
                   Dim after = Summary(s)
                   Assert.Equal(before(0), after(0))
@@ -150,28 +150,13 @@ Public Class ReportTests
         RunUi(Sub()
                   Dim p = NewProduct(12)
                   Open(Main)
-                  ' The dialog stays open (Answer None) until this timer has used it.
-                  Answer = DialogResult.None
-                  Dim failure As Exception = Nothing
-                  Dim t As New Timer With {.Interval = 20}
-                  AddHandler t.Tick, Sub()
-                                         Dim b = Application.OpenForms.OfType(Of backup).FirstOrDefault()
-                                         If b Is Nothing OrElse Not b.Visible Then Return
-                                         t.Stop()
-                                         Answer = DialogResult.OK
-                                         Try
-                                             b.Button2.PerformClick()
-                                             Assert.False(IO.File.Exists(file))
-                                             b.txtfile.Text = file
-                                             b.Button2.PerformClick()
-                                         Catch ex As Exception
-                                             failure = ex
-                                             b.Close()
-                                         End Try
-                                     End Sub
-                  t.Start()
+                  WhenShown(Of backup)(Sub(b)
+                                           b.Button2.PerformClick()
+                                           Assert.False(IO.File.Exists(file))
+                                           b.txtfile.Text = file
+                                           b.Button2.PerformClick()
+                                       End Sub)
                   Main.BackUpToolStripMenuItem.PerformClick()
-                  If failure IsNot Nothing Then Throw failure
                   Assert.Contains("Choose the backup file first", Messages)
                   Assert.Contains("Backup saved to " & file, Messages)
                   Dim ds As New DataSet

@@ -24,6 +24,8 @@ Module TestSupport
         Dim failure As Exception = Nothing
         Dim t As New Thread(Sub()
                                 Messages.Clear()
+                                Handlers.Clear()
+                                Failure = Nothing
                                 Answer = DialogResult.OK
                                 Main.companycode = "1"
                                 Main.loccode = "1"
@@ -35,6 +37,7 @@ Module TestSupport
                                 closer.Start()
                                 Try
                                     body()
+                                    If Failure IsNot Nothing Then Throw Failure
                                 Catch ex As Exception
                                     failure = ex
                                 Finally
@@ -68,10 +71,45 @@ Module TestSupport
         Return New rmdb().fillgrid(sql)
     End Function
 
+    Private Answered As New List(Of Form)
+    Private Handlers As New Dictionary(Of Type, Action(Of Form))
+    Private Failure As Exception
+
+    ''' <summary>Works inside the next modal dialog of type T that opens, before it is answered.</summary>
+    Public Sub WhenShown(Of T As Form)(ByVal action As Action(Of T))
+        Handlers(GetType(T)) = Sub(f) action(CType(f, T))
+    End Sub
+
+    ''' <summary>A dialog stays answered until it hides: the default GnMsgok is shown again and again.</summary>
+    Private Sub Forget(ByVal sender As Object, ByVal e As EventArgs)
+        Dim f As Form = CType(sender, Form)
+        If f.Visible Then Return
+        Answered.Remove(f)
+        RemoveHandler f.VisibleChanged, AddressOf Forget
+    End Sub
+
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not f.Modal OrElse f.Tag Is "answered" Then Continue For
-            f.Tag = "answered"
+            If Not f.Modal OrElse Not f.Visible OrElse Answered.Contains(f) Then Continue For
+            Answered.Add(f)
+            AddHandler f.VisibleChanged, AddressOf Forget
+            Dim handler As Action(Of Form) = Nothing
+            If Handlers.TryGetValue(f.GetType(), handler) Then
+                Handlers.Remove(f.GetType())
+                ' A timer of its own, so that this one goes on answering the dialogs it opens.
+                Dim inside As New System.Windows.Forms.Timer With {.Interval = 1}
+                AddHandler inside.Tick, Sub()
+                                            inside.Stop()
+                                            Try
+                                                handler(f)
+                                            Catch ex As Exception
+                                                If Failure Is Nothing Then Failure = ex
+                                            End Try
+                                            If f.Visible Then f.DialogResult = Answer
+                                        End Sub
+                inside.Start()
+                Continue For
+            End If
             If TypeOf f Is GnMsgok Then
                 Messages.Add(CType(f, GnMsgok).status)
             Else

@@ -1,0 +1,264 @@
+''' <summary>
+''' Customers (Frmcustomer, fndcustomer), the menu master (FRMPRODUCT, fndproduct) and the stock item
+''' master (stockitem, findstockitem), opened from mainfrm as a user does.
+''' </summary>
+Public Class CustomerMenuTests
+
+    ''' <summary>Opens mainfrm. Mono loops painting a maximized MDI child that has AutoSize on
+    ''' (FRMPRODUCT): the host's quirk, so such children get AutoSize off as they are added.</summary>
+    Private Shared Sub OpenMain()
+        Open(Main)
+        AddHandler Main.Controls.OfType(Of MdiClient)().Single().ControlAdded, Sub(s, e) CType(e.Control, Form).AutoSize = False
+    End Sub
+
+    Private Shared Function Unique(ByVal prefix As String) As String
+        Return prefix & DateTime.Now.Ticks.ToString()
+    End Function
+
+    ''' <summary>Picks the grid's first row as a user's click on it does.</summary>
+    Private Shared Sub PickFirst(ByVal dg As DataGridView)
+        Assert.Equal(1, dg.Rows.Count)
+        dg.CurrentCell = dg.Rows(0).Cells(2)
+    End Sub
+
+    Private Shared Function NewTax(ByVal desc As String) As String
+        Dim t As New dstaxmst.TbltaxmstDataTable
+        Dim r As dstaxmst.TbltaxmstRow = t.NewTbltaxmstRow()
+        r.TaxDesc = desc
+        r.TaxRate = 5
+        r.Flag = 0
+        t.AddTbltaxmstRow(r)
+        Call New dstaxmstTableAdapters.TbltaxmstTableAdapter().Update(t)
+        Return CStr(Query("select TaxCode, TaxDesc from Tbltaxmst").Select("TaxDesc='" & desc & "'")(0)("TaxCode"))
+    End Function
+
+    Private Shared Sub NewCategory(ByVal name As String)
+        Dim t As New ds_productcategory.tblcategorymstDataTable
+        Dim r As ds_productcategory.tblcategorymstRow = t.NewtblcategorymstRow()
+        r.CategoryName = name
+        r.Flag = 0
+        t.AddtblcategorymstRow(r)
+        Call New ds_productcategoryTableAdapters.tblcategorymstTableAdapter().Update(t)
+    End Sub
+
+    Private Shared Function Customer(ByVal name As String) As DataRow()
+        Return Query("select * from tblcustomermst").Select("CustomerName='" & name & "'")
+    End Function
+
+    <Fact>
+    Public Sub CustomerSavedFoundByNameAndPhoneAndUpdated()
+        RunUi(Sub()
+                  Dim name As String = Unique("Cust")
+                  Dim phone As String = Right("9" & DateTime.Now.Ticks.ToString(), 11)
+                  Open(Main)
+                  Main.CustomersToolStripMenuItem.PerformClick()
+                  Dim frm = Child(Of Frmcustomer)()
+                  frm.txtcustomername.Text = name
+                  frm.txtaddressline1.Text = "12 Hill Road"
+                  frm.txtaddressline2.Text = "Near Park"
+                  frm.txtcity.Text = "Pune"
+                  frm.txtdistrict.Text = "Pune Dt"
+                  frm.txtstate.Text = "MH"
+                  frm.txtpincode.Text = "411001"
+                  frm.txtph2.Text = phone
+                  frm.CheckBox1.Checked = True
+                  Assert.Equal("12 Hill Road", frm.txtdeladdressline1.Text)
+                  Assert.Equal("411001", frm.txtdelpincode.Text)
+                  frm.Button3.PerformClick()
+                  Dim rows = Customer(name)
+                  Assert.Single(rows)
+                  Assert.Equal("Near Park", rows(0)("Daddressline2"))
+                  Assert.Equal("Pune Dt", rows(0)("Ddistrict"))
+                  Assert.Equal(phone, rows(0)("ph2"))
+                  Assert.Equal("1", CStr(rows(0)("loccode")))
+                  Assert.Equal("1", CStr(rows(0)("companycode")))
+                  Dim id As String = CStr(rows(0)("CUSTOMERID"))
+
+                  ' Find by name loads it; find by phone loads it too.
+                  frm = Child(Of Frmcustomer)()
+                  WhenShown(Of fndcustomer)(Sub(f)
+                                                f.txtcustomername.Text = name
+                                                PickFirst(f.dg)
+                                            End Sub)
+                  frm.Button2.PerformClick()
+                  Assert.Equal(id, RESTAURANT_MANAGER.My.MyProject.Forms.fndcustomer.SelcustomerID)
+                  Assert.Equal("Pune", frm.txtcity.Text)
+                  frm.Button1.PerformClick()
+                  frm = Child(Of Frmcustomer)()
+                  WhenShown(Of fndcustomer)(Sub(f)
+                                                f.txtcustomername.Text = ""
+                                                f.TextBox2.Text = phone
+                                                PickFirst(f.dg)
+                                            End Sub)
+                  frm.Button2.PerformClick()
+                  Assert.Equal(name, frm.txtcustomername.Text)
+                  Assert.Equal(phone, frm.txtph2.Text)
+                  Assert.True(frm.Button4.Enabled)
+                  frm.txtcity.Text = "Mumbai"
+                  frm.txtremark.Text = "No onion"
+                  frm.Button4.PerformClick()
+                  Assert.Contains("Customer Information updated Sucessfully !", Messages)
+                  rows = Customer(name)
+                  Assert.Single(rows)
+                  Assert.Equal("Mumbai", rows(0)("City"))
+                  Assert.Equal("No onion", rows(0)("Remark"))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CustomerWithoutNameOrPhoneIsRefused()
+        RunUi(Sub()
+                  Open(Main)
+                  Main.ToolStripButton1.PerformClick()
+                  Dim frm = Child(Of Frmcustomer)()
+                  Dim name As String = Unique("NoPh")
+                  frm.txtcustomername.Text = name
+                  frm.txtaddressline1.Text = "a1"
+                  frm.txtaddressline2.Text = "a2"
+                  frm.txtcity.Text = "c"
+                  frm.txtstate.Text = "s"
+                  frm.txtpincode.Text = "123456"
+                  frm.Button3.PerformClick()
+                  Assert.Equal("At least One Phone Number is Must", frm.err.GetError(frm.txtph1))
+                  Assert.Empty(Customer(name))
+                  frm.txtph1.Text = "12345678901"
+                  frm.txtcustomername.Text = ""
+                  frm.Button3.PerformClick()
+                  Assert.Equal("Customername cant be empty", frm.err.GetError(frm.txtcustomername))
+                  Assert.Same(frm, Child(Of Frmcustomer)())
+                  Assert.False(frm.Button4.Enabled)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MenuItemSavedWithRecipeFoundAndUpdated()
+        RunUi(Sub()
+                  Dim item As String = Unique("Flour")
+                  Dim prod As String = Unique("Naan")
+                  Dim tax As String = NewTax(Unique("VAT"))
+                  NewCategory(Unique("Dry"))
+                  OpenMain()
+                  Main.ProductsToolStripMenuItem.PerformClick()
+                  Dim frm = Child(Of FRMPRODUCT)()
+                  ' A new stock item from the new-item button, then a fresh form to list it.
+                  WhenShown(Of stockitem)(Sub(f)
+                                                f.txtitemname.Text = item
+                                                f.txtmininvlevel.Text = "5"
+                                                f.txtuom.Text = "kg"
+                                                f.Button3.PerformClick()
+                                            End Sub)
+                  frm.Button6.PerformClick()
+                  Assert.Contains("Record Saved Successfully!", Messages)
+                  frm.Button1.PerformClick()
+                  frm = Child(Of FRMPRODUCT)()
+                  frm.ddstockitem.SelectedIndex = frm.ddstockitem.FindStringExact(item)
+                  Assert.Equal("kg", frm.txtuom.Text)
+                  frm.txtqty.Text = "0.25"
+                  frm.Button7.PerformClick()
+                  frm.txtproductname.Text = prod
+                  frm.txtrate.Text = "40"
+                  frm.cmbtaxcode.SelectedValue = CLng(tax)
+                  frm.Button3.PerformClick()
+                  Assert.Contains("Product Added Sucessfully!", Messages)
+                  Dim p = Query("select * from vw_product").Select("ProductName='" & prod & "'")
+                  Assert.Single(p)
+                  Assert.Equal(tax, CStr(p(0)("TaxCode")))
+                  Assert.Equal(40D, CDec(p(0)("Rate")))
+                  Dim code As String = CStr(p(0)("ProductCode"))
+                  Dim recipe = Query("select * from vw_tblingredidtls").Select("ProductCode=" & code)
+                  Assert.Single(recipe)
+                  Assert.Equal(item, recipe(0)("Itemname"))
+                  Assert.Equal(0.25D, CDec(recipe(0)("qty")))
+
+                  ' Find it, change the rate, add a second recipe line and update.
+                  frm = Child(Of FRMPRODUCT)()
+                  WhenShown(Of fndproduct)(Sub(f)
+                                                f.txtproductname.Text = prod
+                                                PickFirst(f.dg)
+                                            End Sub)
+                  frm.Button2.PerformClick()
+                  Assert.Equal(prod, frm.txtproductname.Text)
+                  Assert.Equal(CLng(tax), CLng(frm.cmbtaxcode.SelectedValue))
+                  Assert.Equal(item, frm.dgingre.Rows(0).Cells(1).Value)
+                  frm.txtrate.Text = "45"
+                  frm.txtqty.Text = "1"
+                  frm.Button7.PerformClick()
+                  frm.Button4.PerformClick()
+                  Assert.Contains("Product information Updated Sucessfully!", Messages)
+                  Assert.Equal(45D, CDec(Query("select * from tblproductmst").Select("ProductCode=" & code)(0)("Rate")))
+                  recipe = Query("select * from tblingredidtls").Select("productcode=" & code, "qty")
+                  Assert.Equal(2, recipe.Length)
+                  Assert.Equal(1D, CDec(recipe(1)("qty")))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MenuItemRefusesEmptyFieldsAndUnknownStockItems()
+        RunUi(Sub()
+                  OpenMain()
+                  Messages.Clear()
+                  Main.ToolStripButton5.PerformClick()
+                  Dim frm = Child(Of FRMPRODUCT)()
+                  Dim prod As String = Unique("Empty")
+                  frm.txtproductname.Text = prod
+                  frm.cmbtaxcode.SelectedIndex = -1
+                  frm.Button3.PerformClick()
+                  Assert.Equal("Rate Must be Filled", frm.err1.GetError(frm.txtrate))
+                  Assert.Equal("Select TaxCode", frm.err1.GetError(frm.cmbtaxcode))
+                  Assert.Empty(Query("select * from tblproductmst").Select("ProductName='" & prod & "'"))
+                  frm.txtqty.Text = ""
+                  frm.Button7.PerformClick()
+                  frm.ddstockitem.Text = Unique("NoSuchItem")
+                  frm.txtqty.Text = "1"
+                  frm.Button7.PerformClick()
+                  Assert.Equal({"You must enter Quantity", "Invalid Item code or Item Name"}, Messages.ToArray())
+                  Assert.Equal(0, frm.dgingre.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StockItemSavedFoundAndUpdated()
+        RunUi(Sub()
+                  Dim item As String = Unique("Rice")
+                  Dim cat1 As String = Unique("Grain")
+                  Dim cat2 As String = Unique("Bulk")
+                  NewCategory(cat1)
+                  NewCategory(cat2)
+                  Open(Main)
+                  Messages.Clear()
+                  Main.StockItemMasterToolStripMenuItem.PerformClick()
+                  Application.DoEvents()
+                  Dim frm As stockitem = Application.OpenForms.OfType(Of stockitem)().Single()
+                  frm.Button3.PerformClick()
+                  Assert.Equal({"Item Name can't be empty", "You must mention minimum inventory Level", "You must enter Unit of Measurement", "Minimum Inventory Level should be Numeric !"}, Messages.ToArray())
+                  frm.txtitemname.Text = item
+                  frm.txtmininvlevel.Text = "10"
+                  frm.txtuom.Text = "kg"
+                  frm.dditemcategory.Text = cat1
+                  frm.Button3.PerformClick()
+                  Dim rows = Query("select * from vw_stockitems").Select("Itemname='" & item & "'")
+                  Assert.Single(rows)
+                  Assert.Equal(cat1, rows(0)("CategoryName"))
+                  Assert.Equal("0", CStr(rows(0)("Flag")))
+
+                  frm.txtitemname.Text = ""
+                  WhenShown(Of findstockitem)(Sub(f)
+                                                Dim i As Integer = f.dg.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(2).Value) = item).Index
+                                                f.dg.CurrentCell = f.dg.Rows(i).Cells(2)
+                                            End Sub)
+                  frm.Button2.PerformClick()
+                  Assert.Equal(item, frm.txtitemname.Text)
+                  Assert.Equal(cat1, frm.dditemcategory.Text)
+                  Assert.True(frm.Button4.Enabled)
+                  frm.txtmininvlevel.Text = "3"
+                  frm.dditemcategory.Text = cat2
+                  frm.rbinactive.Checked = True
+                  frm.Button4.PerformClick()
+                  rows = Query("select * from vw_stockitems").Select("Itemname='" & item & "'")
+                  Assert.Single(rows)
+                  Assert.Equal(cat2, rows(0)("CategoryName"))
+                  Assert.Equal(3D, CDec(rows(0)("Mininvlevel")))
+                  Assert.Equal("1", CStr(rows(0)("Flag")))
+              End Sub)
+    End Sub
+End Class

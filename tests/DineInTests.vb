@@ -1,0 +1,272 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Text.RegularExpressions
+
+''' <summary>
+''' Dine-in jobs from mainfrm's Restaurant Billing entry (Frmtablebooking): the table board, a new
+''' KOT, a table's KOT list, swap table, a table's items billed through frmorder, and the printer
+''' slips (the stand-in .bat files append to spool.txt beside the program).
+''' </summary>
+Public Class DineInTests
+
+    ''' <summary>
+    ''' Under dotnet test the program runs in the test host, whose folder (Application.StartupPath)
+    ''' lacks the printer stand-in that the build puts beside the program: it is copied there.
+    ''' </summary>
+    Shared Sub New()
+        For Each bat As String In {"kot.bat", "inv.bat"}
+            Dim dest As String = Path.Combine(Application.StartupPath, bat)
+            If Not File.Exists(dest) Then File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, bat), dest)
+        Next
+    End Sub
+
+    Private Shared Function Unique(ByVal prefix As String) As String
+        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 10)
+    End Function
+
+    Private Shared Function NewTable() As String
+        Dim name As String = Unique("T")
+        Call New rmsDataSet1TableAdapters.tblloctblmstTableAdapter().Insert(name, 0, 1)
+        Return Query("select tblid, tblname from tblloctblmst").Select("tblname='" & name & "'")(0)("tblid").ToString()
+    End Function
+
+    ''' <summary>A product at the given rate with a 5 % tax.</summary>
+    Private Shared Function NewProduct(ByVal rate As Decimal) As Long
+        Dim tax As String = Unique("X"), name As String = Unique("P")
+        Call New rmsDataSet1TableAdapters.TbltaxmstTableAdapter().Insert(tax, 5, 0)
+        Dim taxcode = Query("select TaxCode, TaxDesc from Tbltaxmst").Select("TaxDesc='" & tax & "'")(0)("TaxCode")
+        Call New rmdb().CreatePRoduct(New product With {.ProductName = name, .TaxCode = taxcode, .ProductRate = rate, .Status = 0})
+        Return CLng(Query("select ProductCode, ProductName from tblproductmst").Select("ProductName='" & name & "'")(0)("ProductCode"))
+    End Function
+
+    ''' <summary>A saved KOT of one line (no tax) for the table, as kot.vb saves it; returns its number.</summary>
+    Private Shared Function MakeKot(ByVal tbl As String, ByVal code As Long, ByVal qty As Decimal, ByVal rate As Decimal) As String
+        Dim db As New rmdb
+        Dim seed As Long = db.getSeed("TMP_ORD")
+        db.Savekotdtls(New product With {.seed = seed, .Productcode = code, .Qty = qty, .Rate = rate, .amount = qty * rate})
+        db.savenewkot(seed, 1, tbl)
+        Return CStr(seed)
+    End Function
+
+    Private Shared Function TableName(ByVal tbl As String) As String
+        Return Query("select tblid, tblname from tblloctblmst").Select("tblid=" & tbl)(0)("tblname").ToString()
+    End Function
+
+    Private Shared Function KotRows(ByVal where As String) As DataRow()
+        Return Query("select kotno, tblid from tblkotmst").Select(where)
+    End Function
+
+    Private Shared Function OpenBoard() As Frmtablebooking
+        Open(Main)
+        Main.KitchenOrderTicketToolStripMenuItem.PerformClick()
+        Return Child(Of Frmtablebooking)()
+    End Function
+
+    Private Shared Function RowOf(ByVal board As Frmtablebooking, ByVal tbl As String) As DataGridViewRow
+        Return board.dg.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(0).Value) = tbl)
+    End Function
+
+    ''' <summary>Raises a protected On... method of a control, as the user's key or click would.</summary>
+    Private Shared Sub Raise(ByVal target As Control, ByVal name As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
+    End Sub
+
+    ''' <summary>Clicks a link column (4 New Kot, 5 Kot List, 6 View / Bill Items) of the table's row.</summary>
+    Private Shared Sub ClickLink(ByVal board As Frmtablebooking, ByVal tbl As String, ByVal col As Integer)
+        Dim row As DataGridViewRow = RowOf(board, tbl)
+        board.dg.CurrentCell = row.Cells(1)
+        Raise(board.dg, "OnCellContentClick", New DataGridViewCellEventArgs(col, row.Index))
+    End Sub
+
+    ''' <summary>Runs open, which shows a modal T, and works inside that form before it is answered.</summary>
+    Private Shared Sub Within(Of T As Form)(ByVal open As Action, ByVal work As Action(Of T))
+        Dim ran As Boolean
+        WhenShown(Of T)(Sub(f)
+                            ran = True
+                            work(f)
+                            If f.IsDisposed Then
+                                ' Mono's modal loop waits for a WM_QUIT (&H12) once its form is disposed
+                                ' inside it, as kot's save does (.NET ends the loop)
+                                Dim swf As Assembly = GetType(Form).Assembly
+                                Dim msg As Type = swf.GetType("System.Windows.Forms.Msg")
+                                swf.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.NonPublic Or BindingFlags.Static, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(Nothing, {Main.Handle, [Enum].ToObject(msg, &H12), IntPtr.Zero, IntPtr.Zero})
+                            End If
+                        End Sub)
+        open()
+        Assert.True(ran, GetType(T).Name & " did not open")
+    End Sub
+
+    Private Shared ReadOnly Spool As String = Path.Combine(Application.StartupPath, "spool.txt")
+
+    Private Shared Function SpoolLength() As Integer
+        Return If(File.Exists(Spool), File.ReadAllText(Spool).Length, 0)
+    End Function
+
+    ''' <summary>Waits for the printer stand-in to append a match of pattern to spool.txt after from.</summary>
+    Private Shared Sub AssertSpooled(ByVal from As Integer, ByVal pattern As String)
+        For i As Integer = 1 To 50
+            If Regex.IsMatch(File.ReadAllText(Spool).Substring(from), pattern) Then Return
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.True(False, "not spooled: " & pattern)
+    End Sub
+
+    ''' <summary>Sets KOT quick print through Common Settings (init.ini).</summary>
+    Private Shared Sub KotQuickPrint(ByVal checked As Boolean)
+        Main.CommonSettingsToolStripMenuItem.PerformClick()
+        Dim f As comsettings = RESTAURANT_MANAGER.My.MyProject.Forms.comsettings
+        f.chkkot.Checked = checked
+        f.Button1.PerformClick()
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub NewKotAddsDeletesTotalsSavesPrintsAndOccupiesTheTable()
+        RunUi(Sub()
+                  Answer = DialogResult.Yes
+                  Dim tbl As String = NewTable(), p1 As Long = NewProduct(100), p2 As Long = NewProduct(50)
+                  Dim board As Frmtablebooking = OpenBoard()
+                  Assert.Equal("VACANT", RowOf(board, tbl).Cells(2).Value)
+                  KotQuickPrint(True)
+                  Dim printed As Integer = SpoolLength()
+                  Try
+                      Within(Of kot)(Sub() ClickLink(board, tbl, 4),
+                                     Sub(k)
+                                         ' Mono's ComboBox matches SelectedValue with Equals, so the String tblid1
+                                         ' that kot_Load sets selects no Int64 tblid there (.NET converts it)
+                                         k.ddtable.SelectedValue = CLng(tbl)
+                                         ' 2 x 100 less 10 % = 180, plus 5 % tax = 189, added with F2
+                                         k.cmbproductcode.SelectedValue = p1
+                                         k.txtqty.Text = "2"
+                                         k.txtdiscount.Text = "10"
+                                         Raise(k, "OnKeyDown", New KeyEventArgs(Keys.F2))
+                                         ' 1 x 50 plus tax = 52.5, added with the button
+                                         k.cmbproductcode.SelectedValue = p2
+                                         k.txtqty.Text = "1"
+                                         k.txtdiscount.Text = ""
+                                         k.Button1.PerformClick()
+                                         Assert.Equal(2, k.dg.RowCount)
+                                         Assert.Equal(241.5D, CDec(k.lblgrandtotal.Text))
+                                         ' the Delete key on the grid removes the selected line
+                                         k.dg.CurrentCell = k.dg.Rows.Cast(Of DataGridViewRow).Single(Function(r) CLng(r.Cells(2).Value) = p2).Cells(3)
+                                         Raise(k.dg, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+                                         Assert.Equal(1, k.dg.RowCount)
+                                         Assert.Equal(189D, CDec(k.lblgrandtotal.Text))
+                                         Raise(k, "OnKeyDown", New KeyEventArgs(Keys.F10))
+                                     End Sub)
+                  Finally
+                      KotQuickPrint(False)
+                  End Try
+                  Dim kotno As String = KotRows("tblid=" & tbl).Single()("kotno").ToString()
+                  ' (under Mono the message box closes at once: kot disposes itself before showing it)
+                  Assert.Equal("KOT Saved Sucessfully: Kot No " & kotno, RESTAURANT_MANAGER.My.MyProject.Forms.GnMsgok.status)
+                  Dim lines As DataRow() = Query("select kotno, productcode, amount from tblkotdtls").Select("kotno='" & kotno & "'")
+                  Assert.Equal(p1, CLng(lines.Single()("productcode")))
+                  AssertSpooled(printed, "Kot NO:\s*" & kotno & " .*Table:\s*" & TableName(tbl))
+                  ' the board, reloaded after the KOT closes
+                  Assert.Equal("<< O C C U P I E D >>", RowOf(board, tbl).Cells(2).Value)
+                  Assert.Equal(189D, CDec(RowOf(board, tbl).Cells(3).Value))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewKotRefusesLettersEmptyQuantityBadDiscountAndAnEmptySave()
+        RunUi(Sub()
+                  Dim tbl As String = NewTable(), p As Long = NewProduct(100)
+                  Dim board As Frmtablebooking = OpenBoard()
+                  Within(Of kot)(Sub() ClickLink(board, tbl, 4),
+                                 Sub(k)
+                                     Dim key As New KeyPressEventArgs("a"c)
+                                     Raise(k.txtqty, "OnKeyPress", key)
+                                     Assert.True(key.Handled)
+                                     k.txtdiscount.Text = "150"
+                                     Assert.Equal("0", k.txtdiscount.Text)
+                                     k.cmbproductcode.SelectedValue = p
+                                     k.txtqty.Text = ""
+                                     k.Button1.PerformClick()
+                                     Assert.Equal("Enter Qty", k.err1.GetError(k.txtqty))
+                                     Assert.Equal(0, k.dg.RowCount)
+                                     Raise(k, "OnKeyDown", New KeyEventArgs(Keys.F10))
+                                     Assert.False(k.IsDisposed)
+                                 End Sub)
+                  Assert.Empty(KotRows("tblid=" & tbl))
+                  Assert.Equal("VACANT", RowOf(board, tbl).Cells(2).Value)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub KotListPrintsAndDeletesATablesKot()
+        RunUi(Sub()
+                  Answer = DialogResult.Yes
+                  Dim tbl As String = NewTable(), p As Long = NewProduct(80)
+                  Dim k1 As String = MakeKot(tbl, p, 1, 80), k2 As String = MakeKot(tbl, p, 2, 80)
+                  Dim board As Frmtablebooking = OpenBoard()
+                  Within(Of filterkot)(Sub() ClickLink(board, tbl, 5),
+                                       Sub(f)
+                                           Assert.Equal(2, f.dg.Rows.Count)
+                                           f.dg.CurrentCell = f.dg.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(1).Value) = k1).Cells(1)
+                                           Dim printed As Integer = SpoolLength()
+                                           f.Button1.PerformClick()
+                                           AssertSpooled(printed, "Kot NO:\s*" & k1 & " .*Table:\s*" & TableName(tbl))
+                                           f.btndelete.PerformClick()
+                                           Assert.Equal(k2, CStr(f.dg.Rows.Cast(Of DataGridViewRow).Single().Cells(1).Value))
+                                       End Sub)
+                  Assert.Equal(k2, KotRows("tblid=" & tbl).Single()("kotno").ToString())
+                  Assert.Empty(Query("select kotno from tblkotdtls").Select("kotno='" & k1 & "'"))
+                  Assert.Equal(160D, CDec(RowOf(board, tbl).Cells(3).Value))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SwapTableMovesTheOpenKotsToAnotherTable()
+        RunUi(Sub()
+                  Dim a As String = NewTable(), b As String = NewTable(), p As Long = NewProduct(60)
+                  Dim k As String = MakeKot(a, p, 1, 60)
+                  Dim board As Frmtablebooking = OpenBoard()
+                  Within(Of swaptable_new)(Sub() board.Button1.PerformClick(),
+                                           Sub(s)
+                                               s.ddfrom.SelectedValue = CLng(a)
+                                               s.ddto.SelectedValue = CLng(b)
+                                               s.Button1.PerformClick()
+                                           End Sub)
+                  Assert.Contains("Swap Table Process Completed Successfully!", Messages)
+                  Assert.Equal(b, KotRows("kotno='" & k & "'").Single()("tblid").ToString())
+                  Assert.Equal("VACANT", RowOf(board, a).Cells(2).Value)
+                  Assert.Equal("<< O C C U P I E D >>", RowOf(board, b).Cells(2).Value)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TableItemsShowTheKotLinesAndBillThemThroughAnOrder()
+        RunUi(Sub()
+                  Dim tbl As String = NewTable(), p1 As Long = NewProduct(40), p2 As Long = NewProduct(30)
+                  MakeKot(tbl, p1, 2, 40)
+                  MakeKot(tbl, p1, 1, 40)
+                  MakeKot(tbl, p2, 1, 30)
+                  Dim board As Frmtablebooking = OpenBoard()
+                  Within(Of tablewiseitems)(Sub() ClickLink(board, tbl, 6),
+                                            Sub(t)
+                                                Assert.Equal(2, t.dg.Rows.Count)
+                                                Assert.Equal(150D, CDec(t.lbltotal.Text.Replace("Total : ", "")))
+                                                Within(Of frmorder)(Sub() t.Button1.PerformClick(),
+                                                                    Sub(o)
+                                                                        ' the new order takes the table's KOT lines
+                                                                        Assert.Equal(CLng(tbl), o.tblid)
+                                                                        Assert.Equal(3, o.dg.RowCount)
+                                                                        Assert.Equal(150D, CDec(o.lblgrandtotal.Text))
+                                                                    End Sub)
+                                            End Sub)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReprintLastBillPrintsTheSlipBesideTheProgram()
+        RunUi(Sub()
+                  Dim slip As String = Unique("BILL")
+                  File.WriteAllText(Path.Combine(Application.StartupPath, "inv.txt"), slip & Environment.NewLine)
+                  Dim printed As Integer = SpoolLength()
+                  OpenBoard().Button3.PerformClick()
+                  AssertSpooled(printed, slip)
+              End Sub)
+    End Sub
+End Class
