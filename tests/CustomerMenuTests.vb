@@ -11,10 +11,6 @@ Public Class CustomerMenuTests
         AddHandler Main.Controls.OfType(Of MdiClient)().Single().ControlAdded, Sub(s, e) CType(e.Control, Form).AutoSize = False
     End Sub
 
-    Private Shared Function Unique(ByVal prefix As String) As String
-        Return prefix & DateTime.Now.Ticks.ToString()
-    End Function
-
     ''' <summary>Picks the grid's first row as a user's click on it does.</summary>
     Private Shared Sub PickFirst(ByVal dg As DataGridView)
         Assert.Equal(1, dg.Rows.Count)

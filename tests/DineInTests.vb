@@ -13,17 +13,6 @@ Public Class DineInTests
     ''' Under dotnet test the program runs in the test host, whose folder (Application.StartupPath)
     ''' lacks the printer stand-in that the build puts beside the program: it is copied there.
     ''' </summary>
-    Shared Sub New()
-        For Each bat As String In {"kot.bat", "inv.bat"}
-            Dim dest As String = Path.Combine(Application.StartupPath, bat)
-            If Not File.Exists(dest) Then File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, bat), dest)
-        Next
-    End Sub
-
-    Private Shared Function Unique(ByVal prefix As String) As String
-        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 10)
-    End Function
-
     Private Shared Function NewTable() As String
         Dim name As String = Unique("T")
         Call New rmsDataSet1TableAdapters.tblloctblmstTableAdapter().Insert(name, 0, 1)

@@ -4,10 +4,6 @@
 ''' </summary>
 Public Class PurchaseStockTests
 
-    Private Function Unique(ByVal prefix As String) As String
-        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 12)
-    End Function
-
     ''' <summary>An active stock item of the given unit, made as the stock item master does; returns its code.</summary>
     Private Function NewItem(ByVal uom As String) As Decimal
         Dim name = Unique("si")
@@ -81,28 +77,6 @@ Public Class PurchaseStockTests
         Return Query("select Itemcode, qtyin, DocrefNo from tblstockledger").Select("Itemcode=" & item).Select(Function(r) New Decimal() {CDec(r("qtyin")), CDec(r("DocrefNo"))}).ToArray()
     End Function
 
-    ''' <summary>Runs work on the form of type T that open shows modally, then closes it.</summary>
-    Private Sub InDialog(Of T As Form)(ByVal open As Action, ByVal work As Action(Of T))
-        Answer = DialogResult.None
-        Dim failure As Exception = Nothing
-        Dim tm As New Timer With {.Interval = 20}
-        AddHandler tm.Tick, Sub()
-                                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                                If f Is Nothing OrElse Not f.Visible Then Return
-                                tm.Stop()
-                                Answer = DialogResult.Yes
-                                Try
-                                    work(f)
-                                Catch ex As Exception
-                                    failure = ex
-                                End Try
-                                f.Close()
-                            End Sub
-        tm.Start()
-        open()
-        If failure IsNot Nothing Then Throw failure
-    End Sub
-
     ''' <summary>Enters the fndpurchase grid row of a purchase, as a user's click does.</summary>
     Private Sub Pick(ByVal fnd As fndpurchase, ByVal id As Decimal)
         Dim row = fnd.dg.Rows.Cast(Of DataGridViewRow).Single(Function(r) CDec(r.Cells(2).Value) = id)
@@ -165,7 +139,8 @@ Public Class PurchaseStockTests
         RunUi(Sub()
                   Dim id = SavePurchase({a, 4, 5})
                   Dim f = Purchase()
-                  InDialog(Of fndpurchase)(Sub() f.Button6.PerformClick(), Sub(fnd) Pick(fnd, id))
+                  WhenShown(Of fndpurchase)(Sub(fnd) Pick(fnd, id))
+                  f.Button6.PerformClick()
                   Assert.Equal({20D, 20D, 0D}, {CDec(f.lblamount.Text), CDec(f.txtpaid.Text), CDec(f.lblbalance.Text)})
                   Assert.Equal(a, CDec(f.dg.Rows.Cast(Of DataGridViewRow).Single().Cells(0).Value))
                   AddLine(f, b, "2", "15")
@@ -190,8 +165,8 @@ Public Class PurchaseStockTests
                   keep = SavePurchase({a, 1, 3})
                   id = SavePurchase({a, 6, 2})
                   Dim f = Purchase()
-                  InDialog(Of fndpurchase)(Sub() f.Button6.PerformClick(),
-                                           Sub(fnd)
+                  Answer = DialogResult.Yes
+                  WhenShown(Of fndpurchase)(Sub(fnd)
                                                Pick(fnd, id)
                                                fnd.Button1.PerformClick()
                                                Dim ch = Application.OpenForms.OfType(Of frmchallan)().Single()
@@ -203,6 +178,7 @@ Public Class PurchaseStockTests
                                                Assert.DoesNotContain(fnd.dg.Rows.Cast(Of DataGridViewRow), Function(r) CDec(r.Cells(2).Value) = id)
                                                Pick(fnd, keep)
                                            End Sub)
+                  f.Button6.PerformClick()
               End Sub)
         Assert.Empty(Query("select PurchaseID from tblpurchasemst").Select("PurchaseID=" & id))
         Assert.Empty(Query("select * from tblpurchasedtls").Select("PURCHASEID=" & id))

@@ -20,7 +20,17 @@ Module TestSupport
         End Get
     End Property
 
+    ''' <summary>A name no earlier run has used: the database keeps its rows between local runs.</summary>
+    Public Function Unique(ByVal prefix As String) As String
+        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 10)
+    End Function
+
     Public Sub RunUi(ByVal body As Action)
+        ' The printer stand-ins must lie beside the program, which here is the test host.
+        For Each bat As String In {"kot.bat", "inv.bat"}
+            Dim dest As String = IO.Path.Combine(Application.StartupPath, bat)
+            If Not IO.File.Exists(dest) Then IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, bat), dest)
+        Next
         Dim failure As Exception = Nothing
         Dim t As New Thread(Sub()
                                 Messages.Clear()
