@@ -215,8 +215,8 @@ Public Class OrderInvoiceTests
                   WhenShown(Of fndorders)(AddressOf PickOrder)
                   g.Button6.PerformClick()
                   ' frmorder's 1 s timer sets the buttons for edit mode: Delete on, Save off
-                  Dim till = Now.AddSeconds(1.2)
-                  Do While Now < till
+                  Dim till = Now.AddSeconds(5)
+                  Do While g.Button3.Enabled AndAlso Now < till
                       Threading.Thread.Sleep(50)
                       Application.DoEvents()
                   Loop
