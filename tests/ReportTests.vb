@@ -13,7 +13,8 @@ Public Class ReportTests
 
     ''' <summary>
     ''' Saves an order of the given lines (product code, qty, rate) as frmorder does: a counter sale
-    ''' (billed "1") is billed at once. Returns the order's row of tblordermst.
+    ''' (billed "1") is billed at once, for no customer (0), so no other test's customer gets these
+    ''' orders. Returns the order's row of tblordermst.
     ''' </summary>
     Private Function Order(ByVal lines As Object()(), Optional ByVal billed As String = "1", Optional ByVal loc As String = "1", Optional ByVal paymode As Long = 1) As DataRow
         Dim db As New rmdb
@@ -25,7 +26,7 @@ Public Class ReportTests
             total += p.amount
             db.SavetmpOrderdtls(p)
         Next
-        Dim h As New rm With {.customerid = "1", .userid = 1, .supplierid = 1, .Ordertype = If(billed = "1", 2, 1), .companycode = "1", .loccode = loc,
+        Dim h As New rm With {.customerid = "0", .userid = 1, .supplierid = 1, .Ordertype = If(billed = "1", 2, 1), .companycode = "1", .loccode = loc,
                               .state = billed, .paymode = paymode, .delcharges = 1, .excharges = 0, .GrandTotal = total + 1, .tableid = 0}
         db.saveorder(New product With {.seed = seed}, h)
         Return Query("select OrderNo, REFDOCNO, BillNo, GrandTotal, Billed from tblordermst").Select("REFDOCNO=" & seed)(0)
