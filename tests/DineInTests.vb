@@ -55,11 +55,6 @@ Public Class DineInTests
         Return board.dg.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(0).Value) = tbl)
     End Function
 
-    ''' <summary>Raises a protected On... method of a control, as the user's key or click would.</summary>
-    Private Shared Sub Raise(ByVal target As Control, ByVal name As String, ByVal e As EventArgs)
-        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
-    End Sub
-
     ''' <summary>Clicks a link column (4 New Kot, 5 Kot List, 6 View / Bill Items) of the table's row.</summary>
     Private Shared Sub ClickLink(ByVal board As Frmtablebooking, ByVal tbl As String, ByVal col As Integer)
         Dim row As DataGridViewRow = RowOf(board, tbl)

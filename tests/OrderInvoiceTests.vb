@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Order, find-order, invoice, re-print and challan jobs, opened from mainfrm as a user does.
 ''' </summary>
@@ -33,10 +31,6 @@ Public Class OrderInvoiceTests
         d.ProdB = prods.Select("ProductName = '" & d.Name & "B'")(0)(0)
         Return d
     End Function
-
-    Private Sub Raise(ByVal name As String, ByVal c As Control, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
 
     ''' <summary>
     ''' Picks the customer through fndcustomer (Search) as a user does. The dialog is closed, not
@@ -109,10 +103,10 @@ Public Class OrderInvoiceTests
 
                   ' quantity and discount take numbers only
                   Dim letter As New KeyPressEventArgs("x"c)
-                  Raise("OnKeyPress", f.txtqty, letter)
+                  Raise(f.txtqty, "OnKeyPress", letter)
                   Assert.True(letter.Handled)
                   Dim digit As New KeyPressEventArgs("7"c)
-                  Raise("OnKeyPress", f.txtdiscount, digit)
+                  Raise(f.txtdiscount, "OnKeyPress", digit)
                   Assert.False(digit.Handled)
 
                   AddLine(f, d.ProdA, "2", "10")    ' (100 - 10%) x 2 = 180 + 5% tax = 189
@@ -123,7 +117,7 @@ Public Class OrderInvoiceTests
                   ' Delete on the grid drops the selected line
                   Dim rowB = f.dg.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = CStr(d.ProdB)).Index
                   f.dg.CurrentCell = f.dg(1, rowB)
-                  Raise("OnKeyDown", f.dg, New KeyEventArgs(Keys.Delete))
+                  Raise(f.dg, "OnKeyDown", New KeyEventArgs(Keys.Delete))
                   Assert.Equal(189D, CDec(f.lblsubtotal.Text))
 
                   f.txtdeliverycharges.Text = "30"
@@ -198,7 +192,7 @@ Public Class OrderInvoiceTests
                   AddLine(f, d.ProdB, "3", "0")     ' 120 + 6 = 126
                   Dim rowA = f.dg.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = CStr(d.ProdA)).Index
                   f.dg.CurrentCell = f.dg(1, rowA)
-                  Raise("OnKeyDown", f.dg, New KeyEventArgs(Keys.Delete))
+                  Raise(f.dg, "OnKeyDown", New KeyEventArgs(Keys.Delete))
                   Assert.Equal(126D, CDec(f.lblsubtotal.Text))
                   f.Button4.PerformClick()
                   Assert.Contains("Order Saved Sucessfully", Messages)

@@ -173,7 +173,7 @@ Public Class PurchaseStockTests
                                                Assert.Equal(id.ToString, ch.challanno)
                                                Assert.NotNull(ReportRows(ch.crv))
                                                ch.Close()
-                                               GetType(Form).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fnd, {New KeyEventArgs(Keys.F4)})
+                                               Raise(fnd, "OnKeyDown", New KeyEventArgs(Keys.F4))
                                                Assert.Equal("Are you sure you want to Delete P.O Receipt '" & id & "'", Messages.Last())
                                                Assert.DoesNotContain(fnd.dg.Rows.Cast(Of DataGridViewRow), Function(r) CDec(r.Cells(2).Value) = id)
                                                Pick(fnd, keep)

@@ -76,6 +76,11 @@ Module TestSupport
         Return Main.MdiChildren.OfType(Of T)().Last()
     End Function
 
+    ''' <summary>Raises a protected On... method of a control, as the user's key or click would.</summary>
+    Public Sub Raise(ByVal target As Control, ByVal name As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
+    End Sub
+
     ''' <summary>Rows of a query without values (filter them with DataTable.Select).</summary>
     Public Function Query(ByVal sql As String) As DataTable
         Return New rmdb().fillgrid(sql)

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>User Management (newuser) and Common settings (comsettings) from mainfrm's menus.</summary>
 Public Class UserSettingsTests
     <Fact>
@@ -34,7 +32,7 @@ Public Class UserSettingsTests
                   f.UserID.Name = "userid"
                   f.sl.Name = "Sl"
                   f.dg.CurrentCell = row.Cells("Sl")
-                  GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.dg, {New DataGridViewCellEventArgs(f.sl.Index, row.Index)})
+                  Raise(f.dg, "OnCellContentClick", New DataGridViewCellEventArgs(f.sl.Index, row.Index))
                   Assert.Equal(name, f.txtusername.Text)
                   Assert.True(f.txtusername.ReadOnly AndAlso f.Button2.Enabled AndAlso f.rb1.Checked AndAlso f.rba.Checked)
                   f.rb2.Checked = True
