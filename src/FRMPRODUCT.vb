@@ -117,6 +117,7 @@ Public Class FRMPRODUCT
     End Sub
 
     Private Sub FRMPRODUCT_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.AutoSize = False ' Mono applies AutoSize to a maximized form and grows it without end; .NET keeps a maximized form's size
         Filltaxcode()
         Button4.Enabled = False
         fillstockitems()
@@ -132,6 +133,7 @@ Public Class FRMPRODUCT
         editmode = False
         ' Keeps the grid to the four designer columns, which bind to dt by DataPropertyName.
         dgingre.AutoGenerateColumns = False
+        dgingre.AllowUserToAddRows = False ' Mono adds a blank row to dt as soon as the grid's new-row line gets the current cell
     End Sub
 
     Private Sub cmbtaxcode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbtaxcode.SelectedIndexChanged

@@ -6,6 +6,9 @@ Public Class Frmtablebooking
         ' puts tables with a running bill first.
         dg.DataSource = d.fillgrid("Select *  from vw_tablebooking where  loccode='" & Replace(mainfrm.loccode, "'", "''") & "' order by amt desc,tblname asc")
         dg.AutoGenerateColumns = False
+        For Each row As DataGridViewRow In dg.Rows ' Mono does not show a link column's Text (UseColumnTextForLinkValue): the cells hold it
+            row.Cells(4).Value = Column1.Text : row.Cells(5).Value = kotlist.Text : row.Cells(6).Value = vwitems.Text
+        Next
         highlight()
     End Sub
 

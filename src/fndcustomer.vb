@@ -24,6 +24,7 @@ Public Class fndcustomer
 
     Private Sub dg_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dg.KeyDown
         If e.KeyCode = Keys.F10 Then
+            Me.DialogResult = DialogResult.OK ' Mono enables the other forms again only when a dialog closes, not when it hides
             Me.Hide()
         End If
     End Sub

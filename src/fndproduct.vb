@@ -1,7 +1,7 @@
 Public Class fndproduct
     Public Selproduct As String
     Private Sub fndproduct_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = Keys.F10 Then Me.Hide()
+        If e.KeyCode = Keys.F10 Then Me.DialogResult = DialogResult.OK : Me.Hide() ' Mono enables the other forms again only when a dialog closes, not when it hides
     End Sub
 
     Private Sub FNDPRODUCT_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

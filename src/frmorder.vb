@@ -14,6 +14,7 @@ Public Class frmorder
     End Sub
 
     Private Sub frmorder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.AutoSize = False ' Mono applies AutoSize to a maximized form and grows it without end; .NET keeps a maximized form's size
 
         addmode = True
 

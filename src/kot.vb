@@ -35,6 +35,7 @@ Public Class kot
     ''' one table.
     ''' </summary>
     Private Sub kot_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.AutoSize = False ' Mono applies AutoSize to a maximized form and grows it without end; .NET keeps a maximized form's size
         pb.Width = Me.Width
         pnlhistory.Visible = False
         addmode = True
@@ -50,7 +51,7 @@ Public Class kot
 
         lblcurr.Text = mainfrm.localcurrency
         ddtable.Text = tblname2
-        ddtable.SelectedValue = tblid1
+        ddtable.SelectedValue = CLng(tblid1) ' Mono matches SelectedValue by type, and tblid is a number
         Button1.Enabled = True
         Button2.Enabled = False
         ddtable.Enabled = False
@@ -408,7 +409,7 @@ Public Class kot
                 p.printkot(SEED.ToString)
             End If
             Me.Close()
-            Me.Dispose()
+            If Me.Modal Then Me.Hide() Else Me.Dispose() ' Mono's modal loop waits for a quit message once its dialog is disposed
             GnMsgok.ShowDialog()
             'save is complete 
         End If

@@ -15,6 +15,7 @@ Public Class purchase
     ''' Loads both lookup lists before adding the grid columns.
     ''' </summary>
     Private Sub purchase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.AutoSize = False ' Mono applies AutoSize to a maximized form and grows it without end; .NET keeps a maximized form's size
         fillstockitems()
         fillvendor()
 
@@ -27,6 +28,7 @@ Public Class purchase
         dg.Columns.Add("Rate", "Rate")
         dg.Columns.Add("Amount", "Amount")
         dg.ReadOnly = True
+        dg.AllowUserToAddRows = False ' Mono shows the new-row line of a ReadOnly grid, and the save loops would send it
         dg.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
     End Sub
 
