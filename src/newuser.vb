@@ -5,6 +5,9 @@ Public Class newuser
 
     Private Sub filldg()
         dg.DataSource = (New rmdb).fillgrid("Select Userid,username from tblusermst where companycode='" & Replace(My.Forms.mainfrm.companycode, "'", "''") & "' and loccode='" & Replace(My.Forms.mainfrm.loccode, "'", "''") & "'")
+        For Each row As DataGridViewRow In dg.Rows ' Mono does not show a link column's Text (UseColumnTextForLinkValue): the cells hold it
+            row.Cells("sl").Value = sl.Text
+        Next
     End Sub
 
     Private Sub newuser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -72,8 +75,8 @@ Public Class newuser
     End Sub
 
     Private Sub dg_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg.CellContentClick
-        userid1 = CStr(dg.CurrentRow.Cells("userid").Value)
-        If e.ColumnIndex = dg.Columns("Sl").Index Then
+        userid1 = CStr(dg.CurrentRow.Cells("UserID").Value) ' Mono finds grid columns by name with case: the designer's names
+        If e.ColumnIndex = dg.Columns("sl").Index Then
             Dim dt As New DataTable
             Dim obj As New rmdb
             dt = obj.fillgrid("select * from tblusermst where userid='" & Replace(userid1, "'", "''") & "'")
