@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports System.Text.RegularExpressions
 
 ''' <summary>
@@ -19,20 +18,24 @@ Public Class DineInTests
         Return Query("select tblid, tblname from tblloctblmst").Select("tblname='" & name & "'")(0)("tblid").ToString()
     End Function
 
-    ''' <summary>A product at the given rate with a 5 % tax.</summary>
-    Private Shared Function NewProduct(ByVal rate As Decimal) As Long
+    ''' <summary>A product at the given rate with a 5 % tax; returns its name.</summary>
+    Private Shared Function NewProduct(ByVal rate As Decimal) As String
         Dim tax As String = Unique("X"), name As String = Unique("P")
         Call New rmsDataSet1TableAdapters.TbltaxmstTableAdapter().Insert(tax, 5, 0)
         Dim taxcode = Query("select TaxCode, TaxDesc from Tbltaxmst").Select("TaxDesc='" & tax & "'")(0)("TaxCode")
         Call New rmdb().CreatePRoduct(New product With {.ProductName = name, .TaxCode = taxcode, .ProductRate = rate, .Status = 0})
-        Return CLng(Query("select ProductCode, ProductName from tblproductmst").Select("ProductName='" & name & "'")(0)("ProductCode"))
+        Return name
+    End Function
+
+    Private Shared Function CodeOf(ByVal product As String) As Long
+        Return CLng(Query("select ProductCode, ProductName from tblproductmst").Select("ProductName='" & product & "'")(0)("ProductCode"))
     End Function
 
     ''' <summary>A saved KOT of one line (no tax) for the table, as kot.vb saves it; returns its number.</summary>
-    Private Shared Function MakeKot(ByVal tbl As String, ByVal code As Long, ByVal qty As Decimal, ByVal rate As Decimal) As String
+    Private Shared Function MakeKot(ByVal tbl As String, ByVal product As String, ByVal qty As Decimal, ByVal rate As Decimal) As String
         Dim db As New rmdb
         Dim seed As Long = db.getSeed("TMP_ORD")
-        db.Savekotdtls(New product With {.seed = seed, .Productcode = code, .Qty = qty, .Rate = rate, .amount = qty * rate})
+        db.Savekotdtls(New product With {.seed = seed, .Productcode = CodeOf(product), .Qty = qty, .Rate = rate, .amount = qty * rate})
         db.savenewkot(seed, 1, tbl)
         Return CStr(seed)
     End Function
@@ -55,11 +58,20 @@ Public Class DineInTests
         Return board.dg.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(0).Value) = tbl)
     End Function
 
+    ''' <summary>Clicks the link text of a grid's cell with the mouse (a cell without text has no link to click).</summary>
+    Friend Shared Sub ClickLink(ByVal grid As DataGridView, ByVal row As Integer, ByVal col As Integer)
+        grid.FirstDisplayedScrollingRowIndex = row   ' scrolled to and shown, as a user sees it
+        Application.DoEvents()
+        Dim cell As Drawing.Rectangle = grid.GetCellDisplayRectangle(col, row, False)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + cell.Height \ 2, 0)
+        For Each raised As String In {"OnMouseDown", "OnMouseClick", "OnMouseUp"}
+            Raise(grid, raised, e)
+        Next
+    End Sub
+
     ''' <summary>Clicks a link column (4 New Kot, 5 Kot List, 6 View / Bill Items) of the table's row.</summary>
     Private Shared Sub ClickLink(ByVal board As Frmtablebooking, ByVal tbl As String, ByVal col As Integer)
-        Dim row As DataGridViewRow = RowOf(board, tbl)
-        board.dg.CurrentCell = row.Cells(1)
-        Raise(board.dg, "OnCellContentClick", New DataGridViewCellEventArgs(col, row.Index))
+        ClickLink(board.dg, RowOf(board, tbl).Index, col)
     End Sub
 
     ''' <summary>Runs open, which shows a modal T, and works inside that form before it is answered.</summary>
@@ -68,13 +80,6 @@ Public Class DineInTests
         WhenShown(Of T)(Sub(f)
                             ran = True
                             work(f)
-                            If f.IsDisposed Then
-                                ' Mono's modal loop waits for a WM_QUIT (&H12) once its form is disposed
-                                ' inside it, as kot's save does (.NET ends the loop)
-                                Dim swf As Assembly = GetType(Form).Assembly
-                                Dim msg As Type = swf.GetType("System.Windows.Forms.Msg")
-                                swf.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.NonPublic Or BindingFlags.Static, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(Nothing, {Main.Handle, [Enum].ToObject(msg, &H12), IntPtr.Zero, IntPtr.Zero})
-                            End If
                         End Sub)
         open()
         Assert.True(ran, GetType(T).Name & " did not open")
@@ -108,7 +113,7 @@ Public Class DineInTests
     Public Sub NewKotAddsDeletesTotalsSavesPrintsAndOccupiesTheTable()
         RunUi(Sub()
                   Answer = DialogResult.Yes
-                  Dim tbl As String = NewTable(), p1 As Long = NewProduct(100), p2 As Long = NewProduct(50)
+                  Dim tbl As String = NewTable(), p1 As String = NewProduct(100), p2 As String = NewProduct(50)
                   Dim board As Frmtablebooking = OpenBoard()
                   Assert.Equal("VACANT", RowOf(board, tbl).Cells(2).Value)
                   KotQuickPrint(True)
@@ -116,23 +121,21 @@ Public Class DineInTests
                   Try
                       Within(Of kot)(Sub() ClickLink(board, tbl, 4),
                                      Sub(k)
-                                         ' Mono's ComboBox matches SelectedValue with Equals, so the String tblid1
-                                         ' that kot_Load sets selects no Int64 tblid there (.NET converts it)
-                                         k.ddtable.SelectedValue = CLng(tbl)
+                                         Assert.Equal(TableName(tbl), k.ddtable.Text)
                                          ' 2 x 100 less 10 % = 180, plus 5 % tax = 189, added with F2
-                                         k.cmbproductcode.SelectedValue = p1
+                                         k.cmbproductcode.Text = p1
                                          k.txtqty.Text = "2"
                                          k.txtdiscount.Text = "10"
                                          Raise(k, "OnKeyDown", New KeyEventArgs(Keys.F2))
                                          ' 1 x 50 plus tax = 52.5, added with the button
-                                         k.cmbproductcode.SelectedValue = p2
+                                         k.cmbproductcode.Text = p2
                                          k.txtqty.Text = "1"
                                          k.txtdiscount.Text = ""
                                          k.Button1.PerformClick()
                                          Assert.Equal(2, k.dg.RowCount)
                                          Assert.Equal(241.5D, CDec(k.lblgrandtotal.Text))
                                          ' the Delete key on the grid removes the selected line
-                                         k.dg.CurrentCell = k.dg.Rows.Cast(Of DataGridViewRow).Single(Function(r) CLng(r.Cells(2).Value) = p2).Cells(3)
+                                         k.dg.CurrentCell = k.dg.Rows.Cast(Of DataGridViewRow).Single(Function(r) CLng(r.Cells(2).Value) = CodeOf(p2)).Cells(3)
                                          Raise(k.dg, "OnKeyDown", New KeyEventArgs(Keys.Delete))
                                          Assert.Equal(1, k.dg.RowCount)
                                          Assert.Equal(189D, CDec(k.lblgrandtotal.Text))
@@ -142,12 +145,12 @@ Public Class DineInTests
                       KotQuickPrint(False)
                   End Try
                   Dim kotno As String = KotRows("tblid=" & tbl).Single()("kotno").ToString()
-                  ' (under Mono the message box closes at once: kot disposes itself before showing it)
-                  Assert.Equal("KOT Saved Sucessfully: Kot No " & kotno, RESTAURANT_MANAGER.My.MyProject.Forms.GnMsgok.status)
+                  Assert.Contains("KOT Saved Sucessfully: Kot No " & kotno, Messages)
                   Dim lines As DataRow() = Query("select kotno, productcode, amount from tblkotdtls").Select("kotno='" & kotno & "'")
-                  Assert.Equal(p1, CLng(lines.Single()("productcode")))
+                  Assert.Equal(CodeOf(p1), CLng(lines.Single()("productcode")))
                   AssertSpooled(printed, "Kot NO:\s*" & kotno & " .*Table:\s*" & TableName(tbl))
-                  ' the board, reloaded after the KOT closes
+                  ' the board, reloaded and usable after the KOT closes
+                  Assert.True(Main.Enabled)
                   Assert.Equal("<< O C C U P I E D >>", RowOf(board, tbl).Cells(2).Value)
                   Assert.Equal(189D, CDec(RowOf(board, tbl).Cells(3).Value))
               End Sub)
@@ -156,7 +159,7 @@ Public Class DineInTests
     <Fact>
     Public Sub NewKotRefusesLettersEmptyQuantityBadDiscountAndAnEmptySave()
         RunUi(Sub()
-                  Dim tbl As String = NewTable(), p As Long = NewProduct(100)
+                  Dim tbl As String = NewTable(), p As String = NewProduct(100)
                   Dim board As Frmtablebooking = OpenBoard()
                   Within(Of kot)(Sub() ClickLink(board, tbl, 4),
                                  Sub(k)
@@ -165,7 +168,7 @@ Public Class DineInTests
                                      Assert.True(key.Handled)
                                      k.txtdiscount.Text = "150"
                                      Assert.Equal("0", k.txtdiscount.Text)
-                                     k.cmbproductcode.SelectedValue = p
+                                     k.cmbproductcode.Text = p
                                      k.txtqty.Text = ""
                                      k.Button1.PerformClick()
                                      Assert.Equal("Enter Qty", k.err1.GetError(k.txtqty))
@@ -182,7 +185,7 @@ Public Class DineInTests
     Public Sub KotListPrintsAndDeletesATablesKot()
         RunUi(Sub()
                   Answer = DialogResult.Yes
-                  Dim tbl As String = NewTable(), p As Long = NewProduct(80)
+                  Dim tbl As String = NewTable(), p As String = NewProduct(80)
                   Dim k1 As String = MakeKot(tbl, p, 1, 80), k2 As String = MakeKot(tbl, p, 2, 80)
                   Dim board As Frmtablebooking = OpenBoard()
                   Within(Of filterkot)(Sub() ClickLink(board, tbl, 5),
@@ -204,13 +207,13 @@ Public Class DineInTests
     <Fact>
     Public Sub SwapTableMovesTheOpenKotsToAnotherTable()
         RunUi(Sub()
-                  Dim a As String = NewTable(), b As String = NewTable(), p As Long = NewProduct(60)
+                  Dim a As String = NewTable(), b As String = NewTable(), p As String = NewProduct(60)
                   Dim k As String = MakeKot(a, p, 1, 60)
                   Dim board As Frmtablebooking = OpenBoard()
                   Within(Of swaptable_new)(Sub() board.Button1.PerformClick(),
                                            Sub(s)
-                                               s.ddfrom.SelectedValue = CLng(a)
-                                               s.ddto.SelectedValue = CLng(b)
+                                               s.ddfrom.SelectedIndex = s.ddfrom.FindStringExact(TableName(a))
+                                               s.ddto.SelectedIndex = s.ddto.FindStringExact(TableName(b))
                                                s.Button1.PerformClick()
                                            End Sub)
                   Assert.Contains("Swap Table Process Completed Successfully!", Messages)
@@ -223,7 +226,7 @@ Public Class DineInTests
     <Fact>
     Public Sub TableItemsShowTheKotLinesAndBillThemThroughAnOrder()
         RunUi(Sub()
-                  Dim tbl As String = NewTable(), p1 As Long = NewProduct(40), p2 As Long = NewProduct(30)
+                  Dim tbl As String = NewTable(), p1 As String = NewProduct(40), p2 As String = NewProduct(30)
                   MakeKot(tbl, p1, 2, 40)
                   MakeKot(tbl, p1, 1, 40)
                   MakeKot(tbl, p2, 1, 30)
