@@ -2,7 +2,8 @@ Public Class Frm_categorymst
 
     Private Sub TblcategorymstBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblcategorymstBindingNavigatorSaveItem.Click
         ' Commit pending edits first, or UpdateAll skips them.
-        Me.Validate()
+        ' Mono's ContainerControl.Validate is not implemented: validating each child pushes its value, a code-set one too.
+        Me.ValidateChildren(ValidationConstraints.None)
         Me.TblcategorymstBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Ds_productcategory)
 
@@ -13,5 +14,10 @@ Public Class Frm_categorymst
         Me.TblflagmstTableAdapter.Fill(Me.Dsflagmst1.tblflagmst)
         Me.TblcategorymstTableAdapter.Fill(Me.Ds_productcategory.tblcategorymst)
 
+    End Sub
+
+    Private Sub TblcategorymstBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TblcategorymstBindingSource.ListChanged
+        ' Mono's BindingSource.AddNew does not move Position to the new row.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then TblcategorymstBindingSource.Position = e.NewIndex
     End Sub
 End Class

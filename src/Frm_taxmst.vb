@@ -2,7 +2,8 @@ Public Class Frm_taxmst
 
     Private Sub TbltaxmstBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbltaxmstBindingNavigatorSaveItem.Click
         ' Commit pending edits first, or UpdateAll skips the last typed change.
-        Me.Validate()
+        ' Mono's ContainerControl.Validate is not implemented: validating each child pushes its value, a code-set one too.
+        Me.ValidateChildren(ValidationConstraints.None)
         Me.TbltaxmstBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Dstaxmst)
 
@@ -13,5 +14,10 @@ Public Class Frm_taxmst
         Me.TblflagmstTableAdapter.Fill(Me.Dsflagmst.tblflagmst)
         Me.TbltaxmstTableAdapter.Fill(Me.Dstaxmst.Tbltaxmst)
 
+    End Sub
+
+    Private Sub TbltaxmstBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TbltaxmstBindingSource.ListChanged
+        ' Mono's BindingSource.AddNew does not move Position to the new row.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then TbltaxmstBindingSource.Position = e.NewIndex
     End Sub
 End Class

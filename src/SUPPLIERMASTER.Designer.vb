@@ -246,7 +246,8 @@ Partial Class SUPPLIERMASTER
         'TblflagmstBindingSource
         '
         Me.TblflagmstBindingSource.DataMember = "tblflagmst"
-        Me.TblflagmstBindingSource.DataSource = Me.BindingSource1
+        ' Mono lists nothing through a BindingSource whose DataSource is another BindingSource.
+        Me.TblflagmstBindingSource.DataSource = Me.Dsflagmst
         '
         'BindingSource1
         '

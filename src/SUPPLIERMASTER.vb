@@ -9,7 +9,8 @@ Public Class SUPPLIERMASTER
 
     Private Sub TBLSUPPLIERMSTBindingNavigatorSaveItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBLSUPPLIERMSTBindingNavigatorSaveItem.Click
         ' Commit the open edit to its row first, or UpdateAll skips it.
-        Me.Validate()
+        ' Mono's ContainerControl.Validate is not implemented: validating each child pushes its value, a code-set one too.
+        Me.ValidateChildren(ValidationConstraints.None)
         Me.TBLSUPPLIERMSTBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DSSUPPLIERMASTER)
 
@@ -20,5 +21,10 @@ Public Class SUPPLIERMASTER
         Me.TblflagmstTableAdapter.Fill(Me.Dsflagmst.tblflagmst)
         Me.TBLSUPPLIERMSTTableAdapter.Fill(Me.DSSUPPLIERMASTER.TBLSUPPLIERMST)
 
+    End Sub
+
+    Private Sub TBLSUPPLIERMSTBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TBLSUPPLIERMSTBindingSource.ListChanged
+        ' Mono's BindingSource.AddNew does not move Position to the new row.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then TBLSUPPLIERMSTBindingSource.Position = e.NewIndex
     End Sub
 End Class

@@ -3,7 +3,8 @@ Public Class vendormst
     Private Sub TblvendormstBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblvendormstBindingNavigatorSaveItem.Click
         ' Validate and EndEdit commit the current row's pending edits to the dataset; otherwise
         ' UpdateAll misses them.
-        Me.Validate()
+        ' Mono's ContainerControl.Validate is not implemented: validating each child pushes its value, a code-set one too.
+        Me.ValidateChildren(ValidationConstraints.None)
         Me.TblvendormstBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Ds_vendormst)
 
@@ -31,5 +32,10 @@ Public Class vendormst
             CompanycodeTextBox.Text = mainfrm.companycode
         End If
 
+    End Sub
+
+    Private Sub TblvendormstBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TblvendormstBindingSource.ListChanged
+        ' Mono's BindingSource.AddNew does not move Position to the new row.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then TblvendormstBindingSource.Position = e.NewIndex
     End Sub
 End Class

@@ -230,7 +230,8 @@ Public Class dslocation
             MyBase.Columns.Add(Me.columnLoccode)
             Me.columnlocname = New Global.System.Data.DataColumn("locname", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnlocname)
-            Me.columnFlag = New Global.System.Data.DataColumn("Flag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            ' Mono's ComboBox.SelectedValue compares exactly (type too): Flag is a Decimal, as the flag list's FlagID.
+            Me.columnFlag = New Global.System.Data.DataColumn("Flag", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFlag)
             Me.columnTinNo = New Global.System.Data.DataColumn("TinNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTinNo)
@@ -259,7 +260,6 @@ Public Class dslocation
             Me.columnLoccode.Unique = true
             Me.columnLoccode.MaxLength = 50
             Me.columnlocname.MaxLength = 50
-            Me.columnFlag.MaxLength = 50
             Me.columnTinNo.MaxLength = 50
             Me.columnAddress1.MaxLength = 50
             Me.columnAddress2.MaxLength = 50

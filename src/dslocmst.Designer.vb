@@ -118,14 +118,14 @@ Public Class dslocmst
         End Sub
         
         Private Sub InitClass()
-            Me.columnLoccode = New Global.System.Data.DataColumn("Loccode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            ' Mono's ComboBox.SelectedValue compares exactly (type too): Loccode is a Decimal, as the table rows' loccode.
+            Me.columnLoccode = New Global.System.Data.DataColumn("Loccode", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLoccode)
             Me.columnlocname = New Global.System.Data.DataColumn("locname", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnlocname)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLoccode}, true))
             Me.columnLoccode.AllowDBNull = false
             Me.columnLoccode.Unique = true
-            Me.columnLoccode.MaxLength = 50
             Me.columnlocname.MaxLength = 50
         End Sub
         

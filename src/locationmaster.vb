@@ -2,7 +2,8 @@ Public Class locationmaster
 
     Private Sub TbllocmstBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbllocmstBindingNavigatorSaveItem.Click
         ' Commits pending edits first; otherwise UpdateAll would miss them.
-        Me.Validate()
+        ' Mono's ContainerControl.Validate is not implemented: validating each child pushes its value, a code-set one too.
+        Me.ValidateChildren(ValidationConstraints.None)
         Me.TbllocmstBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Dslocation)
     End Sub
@@ -13,6 +14,13 @@ Public Class locationmaster
         Me.TblcompanymstTableAdapter.Fill(Me.Dscompany.tblcompanymst)
         Me.TblflagmstTableAdapter.Fill(Me.Dsflagmst.tblflagmst)
         Me.TbllocmstTableAdapter.Fill(Me.Dslocation.tbllocmst)
+        ' Mono's Binding cannot parse an empty box into a Decimal column (.NET stores DBNull), and the failed validation cancels closing.
+        AddHandler RegkeyTextBox.DataBindings("Text").Parse, Sub(s As Object, ev As ConvertEventArgs) If ev.Value.ToString() = "" Then ev.Value = DBNull.Value
 
+    End Sub
+
+    Private Sub TbllocmstBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TbllocmstBindingSource.ListChanged
+        ' Mono's BindingSource.AddNew does not move Position to the new row.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then TbllocmstBindingSource.Position = e.NewIndex
     End Sub
 End Class

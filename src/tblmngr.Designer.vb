@@ -289,7 +289,8 @@ Partial Class tblmngr
         'TbllocmstBindingSource
         '
         Me.TbllocmstBindingSource.DataMember = "tbllocmst"
-        Me.TbllocmstBindingSource.DataSource = Me.BindingSource1
+        ' Mono lists nothing through a BindingSource whose DataSource is another BindingSource.
+        Me.TbllocmstBindingSource.DataSource = Me.Dslocmst
         '
         'BindingSource1
         '

@@ -29,7 +29,8 @@ Public Class tblmngr
     Private Sub TblloctblmstBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblloctblmstBindingNavigatorSaveItem.Click
         ' Validate and EndEdit commit the value still being edited into the current row; without
         ' them UpdateAll misses the last change.
-        Me.Validate()
+        ' Mono's ContainerControl.Validate is not implemented: validating each child pushes its value, a code-set one too.
+        Me.ValidateChildren(ValidationConstraints.None)
         Me.TblloctblmstBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Ds_tablconfig)
 
@@ -49,5 +50,10 @@ Public Class tblmngr
 
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
+    End Sub
+
+    Private Sub TblloctblmstBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TblloctblmstBindingSource.ListChanged
+        ' Mono's BindingSource.AddNew does not move Position to the new row.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then TblloctblmstBindingSource.Position = e.NewIndex
     End Sub
 End Class
