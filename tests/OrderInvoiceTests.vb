@@ -32,17 +32,15 @@ Public Class OrderInvoiceTests
         Return d
     End Function
 
-    ''' <summary>
-    ''' Picks the customer through fndcustomer (Search) as a user does. The dialog is closed, not
-    ''' hidden as its F10 does: under Mono, forms that ShowDialog disabled are enabled again only
-    ''' when the dialog closes.
-    ''' </summary>
+    ''' <summary>Picks the customer through fndcustomer (Search) with F10 on its row, as a user does.</summary>
     Private Sub PickCustomer(ByVal f As frmorder, ByVal d As Data)
         WhenShown(Of fndcustomer)(Sub(fnd)
                                       fnd.txtcustomername.Text = CStr(d.Name)
                                       fnd.dg.CurrentCell = fnd.dg(2, 0)
+                                      Raise(fnd.dg, "OnKeyDown", New KeyEventArgs(Keys.F10))
                                   End Sub)
         f.Button2.PerformClick()
+        Assert.True(f.Enabled AndAlso Main.Enabled)
     End Sub
 
     Private PickName As String
@@ -60,10 +58,11 @@ Public Class OrderInvoiceTests
         f.Button1.PerformClick()
     End Sub
 
+    ''' <summary>An order form as the Food On Call entry opens it: a maximized MDI child of mainfrm.</summary>
     Private Function NewOrder() As frmorder
-        ' Not as the MDI child that the Food On Call entry opens: under Mono an MDI child larger than
-        ' the MDI area makes the area resize without end or fail in its scroll bars.
-        Return Open(New frmorder)
+        Open(Main)
+        Main.OptionsToolStripMenuItem.PerformClick()
+        Return Child(Of frmorder)()
     End Function
 
     ''' <summary>Saves an order of one line A x2 at 10% off (189.00) with delivery 30.</summary>
@@ -176,8 +175,6 @@ Public Class OrderInvoiceTests
         Dim d = NewData()
         RunUi(Sub()
                   Answer = DialogResult.Yes
-                  ' mainfrm stays hidden: Update and Delete open a new frmorder as its MDI child, which
-                  ' under Mono resizes without end in a shown MDI area (see NewOrder)
                   Dim no = SaveOrder(d, False)("OrderNo")
                   PickName = CStr(d.Name)
                   Dim f = NewOrder()
