@@ -4,17 +4,12 @@
 ''' </summary>
 Public Class CustomerMenuTests
 
-    ''' <summary>Opens mainfrm. Mono loops painting a maximized MDI child that has AutoSize on
-    ''' (FRMPRODUCT): the host's quirk, so such children get AutoSize off as they are added.</summary>
-    Private Shared Sub OpenMain()
-        Open(Main)
-        AddHandler Main.Controls.OfType(Of MdiClient)().Single().ControlAdded, Sub(s, e) CType(e.Control, Form).AutoSize = False
-    End Sub
-
-    ''' <summary>Picks the grid's first row as a user's click on it does.</summary>
+    ''' <summary>Picks the grid's first row as a user's click on it does and presses F10 there.</summary>
     Private Shared Sub PickFirst(ByVal dg As DataGridView)
         Assert.Equal(1, dg.Rows.Count)
         dg.CurrentCell = dg.Rows(0).Cells(2)
+        ' fndproduct previews its keys (KeyPreview), fndcustomer takes F10 on its grid
+        Raise(If(TypeOf dg.FindForm() Is fndproduct, CType(dg.FindForm(), Control), dg), "OnKeyDown", New KeyEventArgs(Keys.F10))
     End Sub
 
     Private Shared Function NewTax(ByVal desc As String) As String
@@ -77,6 +72,7 @@ Public Class CustomerMenuTests
                                                 PickFirst(f.dg)
                                             End Sub)
                   frm.Button2.PerformClick()
+                  Assert.True(frm.Enabled AndAlso Main.Enabled)
                   Assert.Equal(id, RESTAURANT_MANAGER.My.MyProject.Forms.fndcustomer.SelcustomerID)
                   Assert.Equal("Pune", frm.txtcity.Text)
                   frm.Button1.PerformClick()
@@ -133,7 +129,7 @@ Public Class CustomerMenuTests
                   Dim prod As String = Unique("Naan")
                   Dim tax As String = NewTax(Unique("VAT"))
                   NewCategory(Unique("Dry"))
-                  OpenMain()
+                  Open(Main)
                   Main.ProductsToolStripMenuItem.PerformClick()
                   Dim frm = Child(Of FRMPRODUCT)()
                   ' A new stock item from the new-item button, then a fresh form to list it.
@@ -151,6 +147,16 @@ Public Class CustomerMenuTests
                   Assert.Equal("kg", frm.txtuom.Text)
                   frm.txtqty.Text = "0.25"
                   frm.Button7.PerformClick()
+                  ' a click under the grid's lines, and a second line deleted with the Delete key: Save writes what the grid shows
+                  Dim line As Drawing.Rectangle = frm.dgingre.GetRowDisplayRectangle(0, False)
+                  Dim under As New MouseEventArgs(MouseButtons.Left, 1, line.X + 60, line.Bottom + line.Height \ 2, 0)
+                  Raise(frm.dgingre, "OnMouseDown", under)
+                  Raise(frm.dgingre, "OnMouseUp", under)
+                  frm.txtqty.Text = "9"
+                  frm.Button7.PerformClick()
+                  frm.dgingre.CurrentCell = frm.dgingre.Rows(1).Cells(1)
+                  frm.dgingre.Rows(1).Selected = True   ' as a click on its row header does
+                  Raise(frm.dgingre, "OnKeyDown", New KeyEventArgs(Keys.Delete))
                   frm.txtproductname.Text = prod
                   frm.txtrate.Text = "40"
                   frm.cmbtaxcode.SelectedValue = CLng(tax)
@@ -173,6 +179,7 @@ Public Class CustomerMenuTests
                                                 PickFirst(f.dg)
                                             End Sub)
                   frm.Button2.PerformClick()
+                  Assert.True(frm.Enabled AndAlso Main.Enabled)
                   Assert.Equal(prod, frm.txtproductname.Text)
                   Assert.Equal(CLng(tax), CLng(frm.cmbtaxcode.SelectedValue))
                   Assert.Equal(item, frm.dgingre.Rows(0).Cells(1).Value)
@@ -191,7 +198,7 @@ Public Class CustomerMenuTests
     <Fact>
     Public Sub MenuItemRefusesEmptyFieldsAndUnknownStockItems()
         RunUi(Sub()
-                  OpenMain()
+                  Open(Main)
                   Messages.Clear()
                   Main.ToolStripButton5.PerformClick()
                   Dim frm = Child(Of FRMPRODUCT)()
