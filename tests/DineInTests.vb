@@ -58,20 +58,9 @@ Public Class DineInTests
         Return board.dg.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(0).Value) = tbl)
     End Function
 
-    ''' <summary>Clicks the link text of a grid's cell with the mouse (a cell without text has no link to click).</summary>
-    Friend Shared Sub ClickLink(ByVal grid As DataGridView, ByVal row As Integer, ByVal col As Integer)
-        grid.FirstDisplayedScrollingRowIndex = row   ' scrolled to and shown, as a user sees it
-        Application.DoEvents()
-        Dim cell As Drawing.Rectangle = grid.GetCellDisplayRectangle(col, row, False)
-        Dim e As New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + cell.Height \ 2, 0)
-        For Each raised As String In {"OnMouseDown", "OnMouseClick", "OnMouseUp"}
-            Raise(grid, raised, e)
-        Next
-    End Sub
-
     ''' <summary>Clicks a link column (4 New Kot, 5 Kot List, 6 View / Bill Items) of the table's row.</summary>
     Private Shared Sub ClickLink(ByVal board As Frmtablebooking, ByVal tbl As String, ByVal col As Integer)
-        ClickLink(board.dg, RowOf(board, tbl).Index, col)
+        TestSupport.ClickLink(board.dg, RowOf(board, tbl).Index, col)
     End Sub
 
     ''' <summary>Runs open, which shows a modal T, and works inside that form before it is answered.</summary>

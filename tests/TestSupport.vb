@@ -81,6 +81,17 @@ Module TestSupport
         target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
     End Sub
 
+    ''' <summary>Clicks the link text of a grid's cell with the mouse (a cell without text has no link to click).</summary>
+    Public Sub ClickLink(ByVal grid As DataGridView, ByVal row As Integer, ByVal col As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(1)   ' the row reached with the arrow keys, which scroll the grid to it
+        Application.DoEvents()
+        Dim cell As Drawing.Rectangle = grid.GetCellDisplayRectangle(col, row, False)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + cell.Height \ 2, 0)
+        For Each raised As String In {"OnMouseDown", "OnMouseClick", "OnMouseUp"}
+            Raise(grid, raised, e)
+        Next
+    End Sub
+
     ''' <summary>Rows of a query without values (filter them with DataTable.Select).</summary>
     Public Function Query(ByVal sql As String) As DataTable
         Return New rmdb().fillgrid(sql)

@@ -28,11 +28,7 @@ Public Class UserSettingsTests
                   Assert.Equal({"100", "0", "pw1", "1"}, {r("USERPOWER").ToString(), r("Flag").ToString(), r("PWDSALT").ToString(), r("loccode").ToString()})
                   ' The location's users are listed; Modify loads one for the update.
                   Dim row As DataGridViewRow = f.dg.Rows.Cast(Of DataGridViewRow).Single(Function(x) CStr(x.Cells("UserName").Value) = name)
-                  ' Mono finds grid columns by name with case (.NET without): name them as the code writes them.
-                  f.UserID.Name = "userid"
-                  f.sl.Name = "Sl"
-                  f.dg.CurrentCell = row.Cells("Sl")
-                  Raise(f.dg, "OnCellContentClick", New DataGridViewCellEventArgs(f.sl.Index, row.Index))
+                  ClickLink(f.dg, row.Index, f.sl.Index)
                   Assert.Equal(name, f.txtusername.Text)
                   Assert.True(f.txtusername.ReadOnly AndAlso f.Button2.Enabled AndAlso f.rb1.Checked AndAlso f.rba.Checked)
                   f.rb2.Checked = True
