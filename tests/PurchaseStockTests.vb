@@ -4,11 +4,15 @@
 ''' </summary>
 Public Class PurchaseStockTests
 
+    Private Names As New Dictionary(Of Decimal, String)
+
     ''' <summary>An active stock item of the given unit, made as the stock item master does; returns its code.</summary>
     Private Function NewItem(ByVal uom As String) As Decimal
         Dim name = Unique("si")
         Call New rmsDataSet1TableAdapters.tblstockitemmstTableAdapter().Insert(name, 0, 1, uom, Nothing)
-        Return CDec(Query("select Itemcode, Itemname from tblstockitemmst").Select("Itemname='" & name & "'")(0)("Itemcode"))
+        Dim code = CDec(Query("select Itemcode, Itemname from tblstockitemmst").Select("Itemname='" & name & "'")(0)("Itemcode"))
+        Names(code) = name
+        Return code
     End Function
 
     Private Function NewVendor() As String
@@ -17,20 +21,12 @@ Public Class PurchaseStockTests
         Return name
     End Function
 
-    ''' <summary>
-    ''' A purchase form behind mainfrm's session. Under Mono it opens top-level: as mainfrm's MDI child
-    ''' it fails to show (Mono throws "Form must be MdiChild" while painting it), and maximized, as its
-    ''' menu entry leaves it, purchase_Resize widens it without end. .NET shows no new-row line in a
-    ''' read-only grid; Mono does, and the save loop would send it as a line, so it is turned off.
-    ''' The MDI child that Save and Update open hits Mono's fault too; other faults reach Messages.
-    ''' </summary>
+    ''' <summary>The purchase form that mainfrm's menu opens (an MDI child, maximized).</summary>
     Private Function Purchase() As purchase
         Open(Main)
-        AddHandler Application.ThreadException, Sub(o, e) If e.Exception.Message <> "Form must be MdiChild" Then Messages.Add(e.Exception.Message)
-        Dim f = Open(New purchase)
-        f.dg.AllowUserToAddRows = False
+        Main.PurchaseStockItemsToolStripMenuItem.PerformClick()
         Messages.Clear()
-        Return f
+        Return Child(Of purchase)()
     End Function
 
     ''' <summary>Lets purchase's timer bring the balance up to date.</summary>
@@ -43,7 +39,7 @@ Public Class PurchaseStockTests
 
     ''' <summary>Adds a line of the given item, qty and rate as a user does.</summary>
     Private Sub AddLine(ByVal f As purchase, ByVal item As Decimal, ByVal qty As String, ByVal rate As String)
-        f.ddstockitem.SelectedValue = CLng(item)
+        f.ddstockitem.SelectedIndex = f.ddstockitem.FindStringExact(Names(item))
         f.txtqty.Text = qty
         f.txtrate.Text = rate
         f.Button2.PerformClick()
@@ -92,7 +88,9 @@ Public Class PurchaseStockTests
     Public Sub PurchaseSavesItsLinesWithTheNewNumberAndEntersTheStock()
         Dim a = NewItem("KG"), b = NewItem("LTR")
         Dim remark = Unique("pr"), vendor = Unique("vn")
+        Dim failures As New List(Of String)
         RunUi(Sub()
+                  AddHandler Application.ThreadException, Sub(o, e) failures.Add(e.Exception.Message)
                   Dim f = Purchase()
                   ' A vendor made through the New button's vendor master shows up when the list gets the focus.
                   f.Button1.PerformClick()
@@ -103,9 +101,7 @@ Public Class PurchaseStockTests
                   f.ddvendor.Text = vendor
                   Assert.Equal(vendor, f.ddvendor.Text)
                   Messages.Clear()
-                  f.ddstockitem.SelectedValue = CLng(a)
-                  f.txtrate.Text = "2.5"
-                  f.Button2.PerformClick()
+                  AddLine(f, a, "", "2.5")
                   Assert.Equal(0, f.dg.Rows.Count)
                   AddLine(f, a, "4", "2.5")
                   AddLine(f, b, "3", "20")
@@ -123,11 +119,18 @@ Public Class PurchaseStockTests
                   f.Button3.PerformClick()
                   Assert.Equal({"You must enter Qty to continue", "Are you sure Rs. '20' is due in this vendor's account !",
                                 "Are you sure Rs. '20' is due in this vendor's account !", "Purchase Order saved  Sucessfully!"}, Messages)
+                  ' Save opens the next purchase form beside this one, usable inside mainfrm.
+                  Dim nxt = Main.MdiChildren.OfType(Of purchase)().Single(Function(p) p IsNot f)
+                  Assert.True(nxt.Visible AndAlso nxt.Button3.Enabled AndAlso nxt.Width <= Main.Width)
               End Sub)
+        Assert.Empty(failures)
         Dim m = Header(remark)
         Assert.Equal(vendor, m("vendorname"))
         Assert.Equal({70D, 50D, 20D}, {CDec(m("Amount")), CDec(m("Paid")), CDec(m("Balance"))})
         Dim id = CDec(m("PurchaseID"))
+        ' Only the two lines entered, no more, reach the details and the stock.
+        Assert.Equal({2, 2}, {Query("select PURCHASEID from tblpurchasedtls").Select("PURCHASEID=" & id).Length,
+                              Query("select DocrefNo, DocType from tblstockledger").Select("DocType='PURCHASE' and DocrefNo=" & id).Length})
         Assert.Equal({({a, 4D, 10D}), ({b, 3D, 60D})}, Lines(id))
         Assert.Equal({({4D, id})}, Ledger(a))
         Assert.Equal({({3D, id})}, Ledger(b))
