@@ -91,7 +91,6 @@ Public Class OrderInvoiceTests
         Dim d = NewData()
         RunUi(Sub()
                   Answer = DialogResult.Yes
-                  Open(Main)
                   Dim f = NewOrder()
                   PickCustomer(f, d)
                   Assert.Equal(CStr(d.Cust), f.txtcustomerid.Text)
@@ -151,7 +150,6 @@ Public Class OrderInvoiceTests
     Public Sub OrderWithoutCustomerProductOrQuantityIsRefused()
         Dim d = NewData()
         RunUi(Sub()
-                  Open(Main)
                   Dim f = NewOrder()
                   f.cmbsupplier.SelectedValue = d.Supplier
                   AddLine(f, d.ProdA, "", "0")
@@ -234,7 +232,6 @@ Public Class OrderInvoiceTests
         Dim d = NewData()
         RunUi(Sub()
                   Answer = DialogResult.Yes
-                  Open(Main)
                   Dim o = SaveOrder(d, True)
                   Assert.Equal(1D, CDec(o("Billed")))
                   Assert.False(IsDBNull(o("BillNo")))
@@ -263,7 +260,6 @@ Public Class OrderInvoiceTests
     Public Sub InvoiceRePrintPrintsTheBillAgain()
         Dim d = NewData()
         RunUi(Sub()
-                  Open(Main)
                   Dim billno = CStr(SaveOrder(d, True)("BillNo"))
                   Main.InvoiceRePrintToolStripMenuItem.PerformClick()
                   Dim bills = Child(Of frmviewBills)()
@@ -278,7 +274,6 @@ Public Class OrderInvoiceTests
     Public Sub ChallanButtonShowsTheChallanOfTheOrderPicked()
         Dim d = NewData()
         RunUi(Sub()
-                  Open(Main)
                   Dim no = SaveOrder(d, False)("OrderNo")
                   Main.ToolStripButton3.PerformClick()
                   Dim fnd = Child(Of fndorders)()
