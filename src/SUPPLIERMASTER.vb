@@ -25,6 +25,15 @@ Public Class SUPPLIERMASTER
 
     Private Sub TBLSUPPLIERMSTBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TBLSUPPLIERMSTBindingSource.ListChanged
         ' Mono's BindingSource.AddNew does not move Position to the new row.
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then TBLSUPPLIERMSTBindingSource.Position = e.NewIndex
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            TBLSUPPLIERMSTBindingSource.Position = e.NewIndex
+            ' Mono's ComboBox keeps the text it showed when the new row's value is in no item; .NET shows none chosen.
+            ComboBox1.Text = ""
+        End If
+    End Sub
+
+    Private Sub TBLSUPPLIERMSTBindingNavigator_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles TBLSUPPLIERMSTBindingNavigator.ItemClicked
+        ' Mono's BindingNavigator does not validate the focused box before Add new or a move: its value would miss the row it leaves.
+        Me.ValidateChildren(ValidationConstraints.None)
     End Sub
 End Class

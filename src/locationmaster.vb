@@ -23,4 +23,9 @@ Public Class locationmaster
         ' Mono's BindingSource.AddNew does not move Position to the new row.
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then TbllocmstBindingSource.Position = e.NewIndex
     End Sub
+
+    Private Sub TbllocmstBindingNavigator_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles TbllocmstBindingNavigator.ItemClicked
+        ' Mono's BindingNavigator does not validate the focused box before Add new or a move: its value would miss the row it leaves.
+        Me.ValidateChildren(ValidationConstraints.None)
+    End Sub
 End Class

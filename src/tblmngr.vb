@@ -54,6 +54,16 @@ Public Class tblmngr
 
     Private Sub TblloctblmstBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TblloctblmstBindingSource.ListChanged
         ' Mono's BindingSource.AddNew does not move Position to the new row.
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then TblloctblmstBindingSource.Position = e.NewIndex
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            TblloctblmstBindingSource.Position = e.NewIndex
+            ' Mono's ComboBox keeps the text it showed when the new row's value is in no item; .NET shows none chosen.
+            ComboBox1.Text = ""
+            ComboBox2.Text = ""
+        End If
+    End Sub
+
+    Private Sub TblloctblmstBindingNavigator_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles TblloctblmstBindingNavigator.ItemClicked
+        ' Mono's BindingNavigator does not validate the focused box before Add new or a move: its value would miss the row it leaves.
+        Me.ValidateChildren(ValidationConstraints.None)
     End Sub
 End Class

@@ -1,8 +1,8 @@
 ''' <summary>
-''' The masters of mainfrm's Masters menu, as a user keeps them: Add new (twice, so that a record
-''' is shown before it: Add new must show a blank one), type, choose in the Flag (and location)
-''' combos, Save; close the window, open it again from the menu, look the records up with the
-''' navigator and read the DB.
+''' The masters of mainfrm's Masters menu, as a user keeps them: Add new, type, choose in the Flag
+''' (and location) combos, Add new at once while the box typed or the list chosen last has the
+''' focus, the second record, Save; close the window, open it again from the menu, look the records
+''' up with the navigator and read the DB.
 ''' </summary>
 Public Class MasterTests
     ''' <summary>The form that a menu entry showed.</summary>
@@ -41,13 +41,14 @@ Public Class MasterTests
                   Open(Main)
                   Dim f = Shown(Of Frm_taxmst)(Main.TaxMasterToolStripMenuItem)
                   For i As Integer = 0 To 1
-                      f.BindingNavigatorAddNewItem.PerformClick()
+                      ClickItem(f.BindingNavigatorAddNewItem)
                       Assert.Equal("", f.TaxDescTextBox.Text)
                       f.TaxDescTextBox.Text = names(i)
-                      f.TaxRateTextBox.Text = {"5", "12.5"}(i)
                       f.ComboBox1.SelectedIndex = 1 - i
-                      f.TbltaxmstBindingNavigatorSaveItem.PerformClick()
+                      f.TaxRateTextBox.Focus()
+                      f.TaxRateTextBox.Text = {"5", "12.5"}(i)
                   Next
+                  ClickItem(f.TbltaxmstBindingNavigatorSaveItem)
                   Close(f)
                   f = Shown(Of Frm_taxmst)(Main.TaxMasterToolStripMenuItem)
                   For i As Integer = 0 To 1
@@ -65,12 +66,13 @@ Public Class MasterTests
                   Open(Main)
                   Dim f = Shown(Of Frm_categorymst)(Main.ProductToolStripMenuItem)
                   For i As Integer = 0 To 1
-                      f.BindingNavigatorAddNewItem.PerformClick()
+                      ClickItem(f.BindingNavigatorAddNewItem)
                       Assert.Equal("", f.CategoryNameTextBox.Text)
                       f.CategoryNameTextBox.Text = names(i)
+                      f.ComboBox1.Focus()
                       f.ComboBox1.SelectedIndex = 1 - i
-                      f.TblcategorymstBindingNavigatorSaveItem.PerformClick()
                   Next
+                  ClickItem(f.TblcategorymstBindingNavigatorSaveItem)
                   Close(f)
                   f = Shown(Of Frm_categorymst)(Main.ProductToolStripMenuItem)
                   For i As Integer = 0 To 1
@@ -88,20 +90,21 @@ Public Class MasterTests
                   Open(Main)
                   Dim f = Shown(Of tblmngr)(Main.TableMasterToolStripMenuItem)
                   For i As Integer = 0 To 1
-                      f.BindingNavigatorAddNewItem.PerformClick()
+                      ClickItem(f.BindingNavigatorAddNewItem)
                       Assert.Equal("", f.TblnameTextBox.Text)
                       f.TblnameTextBox.Text = names(i)
                       f.ComboBox2.SelectedIndex = 1 - i
+                      f.ComboBox1.Focus()
                       f.ComboBox1.SelectedIndex = 0
-                      f.TblloctblmstBindingNavigatorSaveItem.PerformClick()
                   Next
+                  ClickItem(f.TblloctblmstBindingNavigatorSaveItem)
                   Close(f)
                   f = Shown(Of tblmngr)(Main.TableMasterToolStripMenuItem)
                   Assert.Equal("of " & Rows("select tblid from tblloctblmst where loccode = 1").Length, f.BindingNavigatorCountItem.Text)
                   Find(f.TblloctblmstBindingNavigator, f.TblnameTextBox, names(0))
                   Assert.Equal({1, 0}, {f.ComboBox2.SelectedIndex, f.ComboBox1.SelectedIndex})
                   f.ComboBox2.SelectedIndex = 0
-                  f.TblloctblmstBindingNavigatorSaveItem.PerformClick()
+                  ClickItem(f.TblloctblmstBindingNavigatorSaveItem)
               End Sub)
         Assert.Equal({"0|1", "0|1"}, Rows("select Flag, loccode from tblloctblmst where tblname in ('" & String.Join("','", names) & "') order by tblid"))
     End Sub
@@ -113,16 +116,17 @@ Public Class MasterTests
                   Open(Main)
                   Dim f = Shown(Of vendormst)(Main.VendorMasterToolStripMenuItem)
                   For i As Integer = 0 To 1
-                      f.BindingNavigatorAddNewItem.PerformClick()
+                      ClickItem(f.BindingNavigatorAddNewItem)
                       ' Timer1 fills in the branch and company of the blank new record.
                       Threading.Thread.Sleep(300)
                       Application.DoEvents()
                       Assert.Equal("", f.VendornameTextBox.Text)
                       f.VendornameTextBox.Text = names(i)
                       f.ComboBox1.SelectedIndex = 1 - i
+                      f.AddressTextBox.Focus()
                       f.AddressTextBox.Text = "12 Market Road"
-                      f.TblvendormstBindingNavigatorSaveItem.PerformClick()
                   Next
+                  ClickItem(f.TblvendormstBindingNavigatorSaveItem)
                   Close(f)
                   f = Shown(Of vendormst)(Main.VendorMasterToolStripMenuItem)
                   Assert.Equal("of " & Rows("select vendorID from tblvendormst where loccode = 1").Length, f.BindingNavigatorCountItem.Text)
@@ -142,15 +146,16 @@ Public Class MasterTests
                   Open(Main)
                   Dim f = Shown(Of locationmaster)(Main.BranchLocationMasterToolStripMenuItem)
                   For i As Integer = 0 To 1
-                      f.BindingNavigatorAddNewItem.PerformClick()
+                      ClickItem(f.BindingNavigatorAddNewItem)
                       Assert.Equal("", f.LoccodeTextBox.Text)
                       f.LoccodeTextBox.Text = codes(i)
                       f.LocnameTextBox.Text = "Branch " & codes(i)
-                      f.ComboBox1.SelectedIndex = 1 - i
                       f.ComboBox2.SelectedIndex = 0
                       f.PhTextBox.Text = "0484 2223" & i
-                      f.TbllocmstBindingNavigatorSaveItem.PerformClick()
+                      f.ComboBox1.Focus()
+                      f.ComboBox1.SelectedIndex = 1 - i
                   Next
+                  ClickItem(f.TbllocmstBindingNavigatorSaveItem)
                   Close(f)
                   f = Shown(Of locationmaster)(Main.BranchLocationMasterToolStripMenuItem)
                   For i As Integer = 0 To 1
@@ -168,20 +173,22 @@ Public Class MasterTests
                   Open(Main)
                   Dim f = Shown(Of SUPPLIERMASTER)(Main.SupplierMasterToolStripMenuItem)
                   For i As Integer = 0 To 1
-                      f.BindingNavigatorAddNewItem.PerformClick()
-                      Assert.Equal("", f.SUPPLIERNAMETextBox.Text)
+                      ClickItem(f.BindingNavigatorAddNewItem)
+                      ' A new row's list shows no flag, so the user picks one (FLAG may not be null).
+                      Assert.Equal({"", ""}, {f.SUPPLIERNAMETextBox.Text, f.ComboBox1.Text})
                       f.SUPPLIERNAMETextBox.Text = names(i)
                       f.ComboBox1.SelectedIndex = 1 - i
+                      f.MOBILENOTextBox.Focus()
                       f.MOBILENOTextBox.Text = "980001112" & i
-                      f.TBLSUPPLIERMSTBindingNavigatorSaveItem.PerformClick()
                   Next
+                  ClickItem(f.TBLSUPPLIERMSTBindingNavigatorSaveItem)
                   Close(f)
                   f = Shown(Of SUPPLIERMASTER)(Main.SupplierMasterToolStripMenuItem)
                   Find(f.TBLSUPPLIERMSTBindingNavigator, f.SUPPLIERNAMETextBox, names(0))
                   Assert.Equal(1, f.ComboBox1.SelectedIndex)
                   f.ComboBox1.SelectedIndex = 0
                   f.MOBILENOTextBox.Text = "9800011129"
-                  f.TBLSUPPLIERMSTBindingNavigatorSaveItem.PerformClick()
+                  ClickItem(f.TBLSUPPLIERMSTBindingNavigatorSaveItem)
               End Sub)
         Assert.Equal({"0|9800011129", "0|9800011121"}, Rows("select FLAG, MOBILENO from TBLSUPPLIERMST where SUPPLIERNAME in ('" & String.Join("','", names) & "') order by SUPPLIERID"))
     End Sub

@@ -92,6 +92,14 @@ Module TestSupport
         Next
     End Sub
 
+    ''' <summary>Clicks a tool strip button with the mouse, which comes over it first.</summary>
+    Public Sub ClickItem(ByVal item As ToolStripItem)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, item.Bounds.X + item.Width \ 2, item.Bounds.Y + item.Height \ 2, 0)
+        For Each raised As String In {"OnMouseMove", "OnMouseDown", "OnMouseUp"}
+            Raise(item.Owner, raised, e)
+        Next
+    End Sub
+
     ''' <summary>Rows of a query without values (filter them with DataTable.Select).</summary>
     Public Function Query(ByVal sql As String) As DataTable
         Return New rmdb().fillgrid(sql)
