@@ -21,7 +21,7 @@ Public Class Frm_categorymst
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
             TblcategorymstBindingSource.Position = e.NewIndex
             ' Mono's ComboBox keeps the text it showed when the new row's value is in no item; .NET shows none chosen.
-            ComboBox1.Text = ""
+            If ComboBox1.SelectedIndex = -1 Then ComboBox1.Text = ""
         End If
     End Sub
 

@@ -13,6 +13,8 @@ Public Class Frm_taxmst
         ' Flags load first so the combo can match each tax row's Flag value.
         Me.TblflagmstTableAdapter.Fill(Me.Dsflagmst.tblflagmst)
         Me.TbltaxmstTableAdapter.Fill(Me.Dstaxmst.Tbltaxmst)
+        ' Mono's Binding cannot parse an empty box into a Decimal column (.NET stores DBNull), and the failed validation keeps the focus.
+        AddHandler TaxRateTextBox.DataBindings("Text").Parse, Sub(s As Object, ev As ConvertEventArgs) If ev.Value.ToString() = "" Then ev.Value = DBNull.Value
 
     End Sub
 
@@ -21,7 +23,7 @@ Public Class Frm_taxmst
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
             TbltaxmstBindingSource.Position = e.NewIndex
             ' Mono's ComboBox keeps the text it showed when the new row's value is in no item; .NET shows none chosen.
-            ComboBox1.Text = ""
+            If ComboBox1.SelectedIndex = -1 Then ComboBox1.Text = ""
         End If
     End Sub
 

@@ -20,6 +20,8 @@ Public Class SUPPLIERMASTER
         ' Flags load first so the combo box has FlagID values to match each supplier's FLAG.
         Me.TblflagmstTableAdapter.Fill(Me.Dsflagmst.tblflagmst)
         Me.TBLSUPPLIERMSTTableAdapter.Fill(Me.DSSUPPLIERMASTER.TBLSUPPLIERMST)
+        ' Mono's Binding cannot parse an empty box into a Decimal column (.NET stores DBNull), and the failed validation keeps the focus.
+        AddHandler MOBILENOTextBox.DataBindings("Text").Parse, Sub(s As Object, ev As ConvertEventArgs) If ev.Value.ToString() = "" Then ev.Value = DBNull.Value
 
     End Sub
 
@@ -28,7 +30,7 @@ Public Class SUPPLIERMASTER
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
             TBLSUPPLIERMSTBindingSource.Position = e.NewIndex
             ' Mono's ComboBox keeps the text it showed when the new row's value is in no item; .NET shows none chosen.
-            ComboBox1.Text = ""
+            If ComboBox1.SelectedIndex = -1 Then ComboBox1.Text = ""
         End If
     End Sub
 

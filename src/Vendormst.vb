@@ -39,7 +39,7 @@ Public Class vendormst
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
             TblvendormstBindingSource.Position = e.NewIndex
             ' Mono's ComboBox keeps the text it showed when the new row's value is in no item; .NET shows none chosen.
-            ComboBox1.Text = ""
+            If ComboBox1.SelectedIndex = -1 Then ComboBox1.Text = ""
         End If
     End Sub
 

@@ -57,8 +57,8 @@ Public Class tblmngr
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
             TblloctblmstBindingSource.Position = e.NewIndex
             ' Mono's ComboBox keeps the text it showed when the new row's value is in no item; .NET shows none chosen.
-            ComboBox1.Text = ""
-            ComboBox2.Text = ""
+            If ComboBox1.SelectedIndex = -1 Then ComboBox1.Text = ""
+            If ComboBox2.SelectedIndex = -1 Then ComboBox2.Text = ""
         End If
     End Sub
 

@@ -42,6 +42,8 @@ Public Class MasterTests
                   Dim f = Shown(Of Frm_taxmst)(Main.TaxMasterToolStripMenuItem)
                   For i As Integer = 0 To 1
                       ClickItem(f.BindingNavigatorAddNewItem)
+                      ' The new row's empty rate box lets the focus go.
+                      Assert.True(f.TaxDescTextBox.Focus())
                       Assert.Equal("", f.TaxDescTextBox.Text)
                       f.TaxDescTextBox.Text = names(i)
                       f.ComboBox1.SelectedIndex = 1 - i
@@ -73,6 +75,8 @@ Public Class MasterTests
                       f.ComboBox1.SelectedIndex = 1 - i
                   Next
                   ClickItem(f.TblcategorymstBindingNavigatorSaveItem)
+                  ' The saved row's list still shows its flag.
+                  Assert.Equal("Active", f.ComboBox1.Text)
                   Close(f)
                   f = Shown(Of Frm_categorymst)(Main.ProductToolStripMenuItem)
                   For i As Integer = 0 To 1
@@ -176,6 +180,7 @@ Public Class MasterTests
                       ClickItem(f.BindingNavigatorAddNewItem)
                       ' A new row's list shows no flag, so the user picks one (FLAG may not be null).
                       Assert.Equal({"", ""}, {f.SUPPLIERNAMETextBox.Text, f.ComboBox1.Text})
+                      Assert.True(f.SUPPLIERNAMETextBox.Focus())
                       f.SUPPLIERNAMETextBox.Text = names(i)
                       f.ComboBox1.SelectedIndex = 1 - i
                       f.MOBILENOTextBox.Focus()
