@@ -92,6 +92,7 @@ Public Class Frmcustomer
     Private Function customervalidateme() As Boolean
 
         Dim yesno As Boolean = True
+        err.Clear()
 
         If txtcustomername.Text = "" Then
             err.SetError(Me.txtcustomername, "Customername cant be empty")
