@@ -231,6 +231,9 @@ Namespace Global.System.Data.SqlClient
         Public Function GetString(ByVal i As Integer) As String
             Return R.GetString(i)
         End Function
+        Public Sub Close()
+            R.Close()
+        End Sub
     End Class
 
     ' Fill and Update are DbDataAdapter's own, run on the MySqlConnector commands inside.
