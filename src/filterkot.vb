@@ -118,10 +118,10 @@ Public Class filterkot
             If ch = vbYes Then
                 Dim db As New rmdb
                 Dim em As New product
-                ' The invoice is keyed by the refdocno stored against this order number, not by
-                ' the ticket number itself.
-                em.seed = CLng(CStr(SqlHelper.ExecuteScalar(db.getConnection(), CommandType.Text, "Select refdocno from tblordermst where orderno='" + Replace(SelKey, "'", "''") + "'")))
                 Try
+                    ' The invoice is keyed by the refdocno stored against this order number, not by
+                    ' the ticket number itself.
+                    em.seed = CLng(CStr(SqlHelper.ExecuteScalar(db.getConnection(), CommandType.Text, "Select refdocno from tblordermst where orderno='" + Replace(SelKey, "'", "''") + "'")))
                     db.GenerateInvoice(em)
                     GnMsgok.status = "Invoice Generated Sucessfully!"
                     Me.Close()
