@@ -16,7 +16,7 @@ Public Class fndkot
         ' An empty list disables printing and deleting.
         If dg.Rows.Count < 1 Then
 
-
+            SelKey = ""
             btndelete.Enabled = False
             Button1.Enabled = False
             btndelete.Enabled = False
@@ -143,10 +143,10 @@ Public Class fndkot
                 Dim rm As New rmdb
                 Dim p As New product
                 ' The order's refdocno, not the KOT number, is what goes to GenerateInvoice. This
-                ' lookup runs before the Try, so the failure message below covers only the invoice
-                ' call.
-                p.seed = CStr(SqlHelper.ExecuteScalar(rm.getConnection, CommandType.Text, "Select refdocno from tblordermst where orderno=@orderno", New SqlParameter("@orderno", SelKey)))
+                ' lookup runs inside the Try, so the failure message below covers it as well as the
+                ' invoice call.
                 Try
+                    p.seed = CStr(SqlHelper.ExecuteScalar(rm.getConnection, CommandType.Text, "Select refdocno from tblordermst where orderno=@orderno", New SqlParameter("@orderno", SelKey)))
                     rm.GenerateInvoice(p)
                     GnMsgok.status = "Invoice Generated Sucessfully!"
                     Me.Close()
