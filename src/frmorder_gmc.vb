@@ -292,9 +292,9 @@ Public Class frmorder_gmc
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcustomerid.TextChanged
         If txtcustomerid.Text <> "" Then
-            ' A non-numeric ID makes CInt throw. An ID with no customer row makes Rows(0) throw in
-            ' filladdress.
-            filladdress(CInt(txtcustomerid.Text))
+            ' Only a whole-number ID is looked up. An ID with no customer row leaves the labels as
+            ' they are in filladdress.
+            If Integer.TryParse(txtcustomerid.Text, Nothing) Then filladdress(CInt(txtcustomerid.Text))
             fillhistory(txtcustomerid.Text)
 
 
@@ -311,6 +311,7 @@ Public Class frmorder_gmc
 
         Dim t5 As New DataTable
         t5 = querytable("Select * from tblcustomermst where customerid =@customerid", New SqlParameter("@customerid", CustomerID1))
+        If t5.Rows.Count = 0 Then Exit Sub
         lblcustomername.Text = t5.Rows(0).Item("Customername")
         lbladd1.Text = t5.Rows(0).Item("DAddressline1")
         lbladd2.Text = t5.Rows(0).Item("DAddressline2")
@@ -331,7 +332,9 @@ Public Class frmorder_gmc
     End Sub
 
     Private Sub cmbsupplier_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbsupplier.GotFocus
+        Dim sel As Object = cmbsupplier.SelectedValue
         fillsupplier()
+        If sel IsNot Nothing Then cmbsupplier.SelectedValue = sel
 
     End Sub
     Private Sub cmbsupplier_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbsupplier.SelectedIndexChanged
@@ -512,14 +515,14 @@ Public Class frmorder_gmc
             ' The supplier is chosen by matching its name text, not by value.
             cmbsupplier.Text = queryscalar("Select suppliername from tblsuppliermst where supplierid=@supplierid", New SqlParameter("@supplierid", t5.Rows(0).Item("supplierid").ToString()))
             Dim a As String = t5.Rows(0).Item("ordertype")
-            If a = "1 " Then
+            If a = "1" Then
                 hd.Checked = True
             ElseIf a = "2" Then
                 cs.Checked = True
             End If
 
             Dim b As String = t5.Rows(0).Item("paymode")
-            If b = "1 " Then
+            If b = "1" Then
                 rbcash.Checked = True
             ElseIf b = "2" Then
                 rbcard.Checked = True
@@ -565,7 +568,7 @@ Public Class frmorder_gmc
 
     Private Sub fillsubtotal()
         If addmode = True Then
-            lblsubtotal.Text = queryscalar("Select sum(amount) from tmp_tblorderdtls where orderno=@orderno", New SqlParameter("@orderno", SEED))
+            lblsubtotal.Text = queryscalar("Select coalesce(sum(amount),0) from tmp_tblorderdtls where orderno=@orderno", New SqlParameter("@orderno", SEED))
         End If
 
         If addmode = False Then
