@@ -8,7 +8,7 @@ Public Class kot
     Public tblname2 As String
     ''' <summary>
     ''' KeyPreview is on, so these keys work from any control on the form. Errors from F2 are
-    ''' swallowed, but errors from F10 are not.
+    ''' shown in a message box, and errors from F10 are not caught.
     ''' </summary>
     Private Sub kot_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F4 Then
@@ -19,7 +19,8 @@ Public Class kot
         If e.KeyCode = Keys.F2 Then
             Try
                 savedetails()
-            Catch
+            Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End If
         If e.KeyCode = Keys.F10 Then
@@ -426,10 +427,12 @@ Public Class kot
     End Sub
     ''' <summary>
     ''' addmode and SEED are set before filldg so that filldg loads this kot and takes the edit
-    ''' branch. An unknown kot number makes Rows(0) throw, and the empty Catch then leaves the form
-    ''' as it was.
+    ''' branch. An unknown kot number makes Rows(0) throw, and the Catch then restores the mode and
+    ''' kot number and shows the error.
     ''' </summary>
     Public Sub editorder(ByVal Orderno As String)
+        Dim oldaddmode As Boolean = addmode
+        Dim oldseed As String = SEED
         Try
             Dim rm As New rmdb
             Dim tb As New DataTable
@@ -451,7 +454,10 @@ Public Class kot
                 dg.DataSource = SqlHelper.ExecuteDataset(r.getConnection, CommandType.Text, "Select * from vw_kotdtls where kotno=@kotno", TextParam("@kotno", Orderno)).Tables(0)
 
             End If
-        Catch
+        Catch ex As Exception
+            addmode = oldaddmode
+            SEED = oldseed
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -488,7 +494,7 @@ Public Class kot
                 lblgrandtotal.Text = SqlHelper.ExecuteScalar(s.getConnection, CommandType.Text, "Select coalesce(sum(amount),0) from vw_kotdtls where kotno=@kotno and markedfordel is null", TextParam("@kotno", SEED))
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub calculategrandtotal()
@@ -514,6 +520,8 @@ Public Class kot
                 s.deletekot(p)
                 GnMsgok.status = "Kot Deleted  Sucessfully"
                 Dim k As New kot
+                k.tblid1 = CStr(ddtable.SelectedValue)
+                k.tblname2 = ddtable.Text
                 k.MdiParent = mainfrm
                 Me.Close()
                 Me.Dispose()
