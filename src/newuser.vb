@@ -148,6 +148,10 @@ Public Class newuser
         saveok.status = "Record Updated Successfully !"
         saveok.ShowDialog()
         txtusername.Text = ""
+        txtusername.BackColor = SystemColors.Window
+        txtusername.ReadOnly = False
+        Button1.Enabled = True
+        Button2.Enabled = False
         filldg()
     End Sub
 

@@ -36,6 +36,8 @@ Public Class UserSettingsTests
                   f.txtpwd2.Text = "pw2"
                   f.Button2.PerformClick()
                   Assert.Equal("Record Updated Successfully !", Messages.Last())
+                  ' The form is ready for a new user again.
+                  Assert.True(f.Button1.Enabled AndAlso Not f.txtusername.ReadOnly)
                   ' The user logs in with the new password and power.
                   Main.username = Nothing
                   Dim login = Open(New login)
