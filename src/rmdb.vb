@@ -41,6 +41,7 @@ Public Class rmdb
         cmd = New SqlCommand("Select count(*) from vw_customermst where Ph1=@ph or " + "Ph2=@ph  or " + "Ph3=@ph or " + "Ph4=@ph or " + "Ph5=@ph", cn)
         cmd.Parameters.Add(TextParam("@ph", rm.PhoneNumber1))
         count = CLng(cmd.ExecuteScalar)
+        cn.Close()
         If count >= 1 Then Return True Else Return False
 
     End Function
@@ -167,8 +168,9 @@ Public Class rmdb
             calgrandtotal = Grandtotal
             Taxamount = calgrandtotal * (sdr("taxrate") / 100)
             Grandtotal = Grandtotal + Taxamount
-            SqlHelper.ExecuteNonQuery(rmdb.getConnection, CommandType.Text, "update tblkotdtls set discount='" & CStr(discount) & "',amount='" & CStr(Grandtotal) & "',taxamount='" & CStr(Taxamount) & "' where kotno in (Select kotno from tblkotmst where tblid=@tblid) and Productcode=@productcode", TextParam("@tblid", tblid), TextParam("@productcode", CStr(sdr("productcode"))))
+            SqlHelper.ExecuteNonQuery(rmdb.getConnection, CommandType.Text, "update tblkotdtls set discount='" & CStr(discount) & "',amount='" & CStr(Grandtotal) & "',taxamount='" & CStr(Taxamount) & "' where sno=@sno", TextParam("@sno", CStr(sdr("sno"))))
         Loop
+        sdr.Close()
 
     End Function
     Public Function getSeed(ByVal doctype As String) As Long
@@ -450,6 +452,7 @@ Public Class rmdb
 
             dd.Items.Add(sdr("loccode"))
         End While
+        sdr.Close()
 
     End Sub
     Public Sub FillListView(ByRef MyListView As ListView, ByRef myData As SqlDataReader)
@@ -475,7 +478,7 @@ Public Class rmdb
                 If myData.IsDBNull(i) Then
                     Item.SubItems.Add("")
                 Else
-                    Item.SubItems.Add(myData.GetString(i))
+                    Item.SubItems.Add(myData(i).ToString())
                 End If
             Next
 
@@ -488,7 +491,7 @@ Public Class rmdb
     End Sub
     Public Function getcustomersales(ByVal rm As rm) As String
         Dim sales As Object
-        sales = SqlHelper.ExecuteScalar(Me.cnstr, CommandType.Text, "Select sum(Sales) from vw_topmostcustomers where customerid=@customerid", TextParam("@customerid", rm.customerid))
+        sales = SqlHelper.ExecuteScalar(Me.cnstr, CommandType.Text, "Select coalesce(sum(Sales),0) from vw_topmostcustomers where customerid=@customerid", TextParam("@customerid", rm.customerid))
         Return CStr(sales)
     End Function
     Public Function gnchecknumeric(ByVal val As Long) As Boolean
@@ -558,6 +561,7 @@ Public Class rmdb
 		sw.WriteLine("{0,7}{1,7} {2,10}{3,10},{4,10}{5,10}", "BILL NO:", sdr2("bILLNO"), " Bill Date:", sdr2("Billdt1"), "Table:", sdr2("tblname"))
 		sw.WriteLine("-----------------------------------------------------------------------")
 		sw.WriteLine("{0,20}{1,7}{2,10}{3,10}{4,10}{5,10}", "Item", "Qty", "Rate", "Disc(%) ", "TaxRate(%) ", "Amount")
+		sdr2.Close()
 		sw.WriteLine("-----------------------------------------------------------------------")
 		While sdr.Read
 
@@ -565,10 +569,12 @@ Public Class rmdb
 
 
 		End While
+		sdr.Close()
 		sw.WriteLine("-----------------------------------------------------------------------")
 		sdr = SqlHelper.ExecuteReader(rmdb.getConnection, CommandType.Text, "Select sum(amount) as Totamt from vw_billprinting where billno=@billno", TextParam("@billno", Billno))
 		sdr.Read()
 		sw.WriteLine("{0,35}{1,7}{2,10}", "Grand Total Rs:", ":", Math.Round(sdr("totamt")))
+		sdr.Close()
 		sw.WriteLine("-----------------------------------------------------------------------")
 		sw.WriteLine("T H A N K S ...  V I S I T   A G A I N .")
 		sw.WriteLine("")
@@ -601,6 +607,7 @@ Public Class rmdb
 		sw.WriteLine("{0,7}{1,7} {2,10}{3,10},{4,10}{5,10}", "BILL NO:", sdr2("bILLNO"), " Bill Date:", sdr2("Billdt1"), "Table:", sdr2("tblname"))
 		sw.WriteLine("-----------------------------------------------------------------------")
 		sw.WriteLine("{0,20}{1,7}{2,10}{3,10}{4,10}", "Item", "Qty", "Rate", "Disc(%) ", "Amount")
+		sdr2.Close()
 		sw.WriteLine("-----------------------------------------------------------------------")
 		While sdr.Read
 
@@ -608,10 +615,12 @@ Public Class rmdb
 
 
 		End While
+		sdr.Close()
 		sw.WriteLine("-----------------------------------------------------------------------")
 		sdr = SqlHelper.ExecuteReader(rmdb.getConnection, CommandType.Text, "Select sum(amount) as Totamt from vw_billprinting where billno=@billno", TextParam("@billno", Billno))
 		sdr.Read()
 		sw.WriteLine("{0,35}{1,7}{2,10}", "Grand Total Rs:", ":", Math.Round(sdr("totamt")))
+		sdr.Close()
 		sw.WriteLine("-------------------(Inclusive of All Taxes)-----")
 		sw.WriteLine("-----------------------------------------------------------------------")
 		sw.WriteLine("T H A N K S ...  V I S I T   A G A I N .")
@@ -644,6 +653,7 @@ Public Function printkot(ByVal kotno As String)
         sw.WriteLine("{0,7}{1,7} {2,10}{3,10},{4,10}{5,10}", "Kot NO:", sdr2("Kotno"), " Kot Date: ", sdr2("kotdt"), "Table:", sdr2("tblname"))
         sw.WriteLine("-----------------------------------------------------------------------")
         sw.WriteLine("{0,20}{1,7}{2,10}{3,10}{4,10}{5,10}", "Item", "Qty", "Rate", "Disc(%) ", "TaxRate(%) ", "Amount")
+        sdr2.Close()
         sw.WriteLine("-----------------------------------------------------------------------")
         While sdr.Read
 
@@ -651,10 +661,12 @@ Public Function printkot(ByVal kotno As String)
 
 
         End While
+        sdr.Close()
         sw.WriteLine("-----------------------------------------------------------------------")
         sdr = SqlHelper.ExecuteReader(rmdb.getConnection, CommandType.Text, "Select sum(amount) as Totamt from vw_kotdtls where kotno=@kotno", TextParam("@kotno", kotno))
         sdr.Read()
         sw.WriteLine("{0,35}{1,7}{2,10}", "Grand Total Rs:", ":", Math.Round(sdr("totamt")))
+        sdr.Close()
         sw.WriteLine("-----------------------------------------------------------------------")
         sw.WriteLine("")
 

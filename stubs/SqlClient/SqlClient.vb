@@ -228,9 +228,6 @@ Namespace Global.System.Data.SqlClient
         Public Function IsDBNull(ByVal i As Integer) As Boolean
             Return R.IsDBNull(i)
         End Function
-        Public Function GetString(ByVal i As Integer) As String
-            Return R.GetString(i)
-        End Function
         Public Sub Close()
             R.Close()
         End Sub
