@@ -238,6 +238,11 @@ Public Class CustomerMenuTests
                   frm.txtmininvlevel.Text = "10"
                   frm.txtuom.Text = "kg"
                   frm.dditemcategory.Text = cat1
+                  frm.txtmininvlevel.Text = "1O"   ' a letter O typed for a zero
+                  Messages.Clear()
+                  frm.Button3.PerformClick()
+                  Assert.Equal({"Minimum Inventory Level should be Numeric !"}, Messages.ToArray())
+                  frm.txtmininvlevel.Text = "10"
                   frm.Button3.PerformClick()
                   Dim rows = Query("select * from vw_stockitems").Select("Itemname='" & item & "'")
                   Assert.Single(rows)
