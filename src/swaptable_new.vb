@@ -29,9 +29,9 @@ Public Class swaptable_new
 
         Try
             Dim obj As New rmdb
-            ' Reassigns every tblkotmst row of the source table in one statement, whatever its
-            ' Flag.
-            SqlHelper.ExecuteNonQuery(obj.getConnection, CommandType.Text, "Update tblkotmst set tblid=@totbl where tblid=@fromtbl", New SqlParameter("@totbl", CStr(ddto.SelectedValue)), New SqlParameter("@fromtbl", CStr(ddfrom.SelectedValue)))
+            ' Reassigns the tblkotmst rows of the source table that still have Flag '0', in one
+            ' statement.
+            SqlHelper.ExecuteNonQuery(obj.getConnection, CommandType.Text, "Update tblkotmst set tblid=@totbl where tblid=@fromtbl and Flag='0'", New SqlParameter("@totbl", CStr(ddto.SelectedValue)), New SqlParameter("@fromtbl", CStr(ddfrom.SelectedValue)))
             MsgBox("Swap Table Process Completed Successfully!")
             ' Reload both lists so they reflect the moved orders.
             fill_from_tbl()
