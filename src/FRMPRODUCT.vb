@@ -20,6 +20,7 @@ Public Class FRMPRODUCT
     ''' </summary>
     Private Function validateme() As Boolean
         Dim flg As Boolean = True
+        err1.Clear()
         If txtproductname.Text = "" Then
             err1.SetError(txtproductname, "Productname Must be Filled")
             flg = False
@@ -245,9 +246,11 @@ Public Class FRMPRODUCT
          ' added.
          Dim rd As SqlDataReader = SqlHelper.ExecuteReader(dob.getConnection, CommandType.Text, "select itemcode from tblstockitemmst where itemname=@itemname", New SqlParameter("@itemname", ddstockitem.Text))
          If rd.Read = False Then
+             rd.Close()
              MsgBox("Invalid Item code or Item Name")
              Exit Sub
          End If
+         rd.Close()
          If editmode = False Then
              savetmp(ddstockitem.SelectedValue, ddstockitem.Text, txtqty.Text, txtuom.Text)
          Else

@@ -19,6 +19,7 @@ Public Class filterkot
 
             Label1.Visible = True
         Else
+            SelKey = ""
             btndelete.Enabled = False
             Button1.Enabled = False
             btndelete.Enabled = False

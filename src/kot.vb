@@ -370,6 +370,7 @@ Public Class kot
     ''' </summary>
     Private Function validateproductline() As Boolean
         Dim result As Boolean = True
+        err1.Clear()
         If cmbproductcode.Text = "" Then
             err1.SetError(cmbproductcode, "Select a Valid Product")
             result = False
@@ -386,6 +387,7 @@ Public Class kot
     End Function
     Private Function validateHdr() As Boolean
         Dim result As Boolean = True
+        err1.Clear()
         If dg.RowCount < 1 Then
             err1.SetError(cmbproductcode, "Add at least one product !")
             result = False

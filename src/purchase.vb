@@ -337,6 +337,7 @@ Public Class purchase
             dg.Rows.Add(row)
 
         End While
+        dr.Close()
     End Sub
 
     ''' <summary>

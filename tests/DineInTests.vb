@@ -190,6 +190,13 @@ Public Class DineInTests
                   Assert.Equal(k2, KotRows("tblid=" & tbl).Single()("kotno").ToString())
                   Assert.Empty(Query("select kotno from tblkotdtls").Select("kotno='" & k1 & "'"))
                   Assert.Equal(160D, CDec(RowOf(board, tbl).Cells(3).Value))
+                  ' Once the last ticket is deleted, F4 has no ticket left to act on.
+                  Within(Of filterkot)(Sub() ClickLink(board, tbl, 5),
+                                       Sub(f)
+                                           f.btndelete.PerformClick()
+                                           Raise(f, "OnKeyDown", New KeyEventArgs(Keys.F4))
+                                       End Sub)
+                  Assert.DoesNotContain(Messages, Function(m) m.Contains("delete the Order"))
               End Sub)
     End Sub
 
