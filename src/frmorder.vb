@@ -349,7 +349,7 @@ Public Class frmorder
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcustomerid.TextChanged
 
-        If txtcustomerid.Text <> "" Then
+        If Integer.TryParse(txtcustomerid.Text, Nothing) Then
             Dim CustomerID1 As Integer = txtcustomerid.Text
             Dim customerid2 As String = CustomerID1
             filladdress(customerid2)
@@ -387,7 +387,9 @@ Public Class frmorder
         cmbsupplier.ValueMember = "Supplierid"
     End Sub
     Private Sub cmbsupplier_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbsupplier.GotFocus
+        Dim sel As Object = cmbsupplier.SelectedValue
         fillsupplier()
+        If sel IsNot Nothing Then cmbsupplier.SelectedValue = sel
     End Sub
 
     Private Sub cmbsupplier_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbsupplier.SelectedIndexChanged
@@ -396,6 +398,7 @@ Public Class frmorder
 
     Private Function validateproductline() As Boolean
         Dim x As Boolean = True
+        err1.Clear()
         If cmbproductcode.Text = "" Then
             Me.err1.SetError(Me.cmbproductcode, "Select a Valid Product")
             x = False
@@ -415,6 +418,7 @@ Public Class frmorder
     Private Function validateHdr() As Boolean
 
         Dim x As Boolean = True
+        err1.Clear()
 
         If txtcustomerid.Text = "" Then
             Me.err1.SetError(Me.cmbproductcode, "Enter customername")
@@ -569,11 +573,14 @@ Public Class frmorder
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         fndorders.ShowDialog()
         If fndorders.SelKey <> "" Then
-
+            Dim oldaddmode As Boolean = addmode
+            Dim oldseed As String = SEED
             Try
                 editorder(fndorders.SelKey)
-            Catch
-
+            Catch ex As Exception
+                addmode = oldaddmode
+                SEED = oldseed
+                MsgBox(ex.Message)
             End Try
 
         End If
@@ -651,7 +658,7 @@ Public Class frmorder
     Private Sub fillsubtotal()
         Dim obj As New rmdb
         If addmode Then
-            lblsubtotal.Text = SqlHelper.ExecuteScalar(obj.getConnection, CommandType.Text, "Select sum(amount) from tmp_tblorderdtls where orderno='" + SEED + "'")
+            lblsubtotal.Text = SqlHelper.ExecuteScalar(obj.getConnection, CommandType.Text, "Select coalesce(sum(amount),0) from tmp_tblorderdtls where orderno='" + SEED + "'")
         End If
         If Not addmode Then
             lblsubtotal.Text = SqlHelper.ExecuteScalar(obj.getConnection, CommandType.Text, "Select coalesce(sum(amount),0) from tmp_edittblorderdtls where orderno= (Select refdocno from tblordermst where orderno='" + SEED + "')")

@@ -345,6 +345,7 @@ Public Class frmorder_gmc
 
     Private Function validateproductline() As Boolean
         Dim functionreturn As Boolean = True
+        err1.Clear()
         If cmbproductcode.Text = "" Then
             err1.SetError(cmbproductcode, "Select a Valid Product")
             functionreturn = False
@@ -365,6 +366,7 @@ Public Class frmorder_gmc
     End Function
     Private Function validateHdr() As Boolean
         Dim functionreturn As Boolean = True
+        err1.Clear()
         If txtcustomerid.Text = "" Then
             err1.SetError(cmbproductcode, "Enter customername")
             functionreturn = False
@@ -479,11 +481,16 @@ Public Class frmorder_gmc
 
         fndorders.ShowDialog()
         If fndorders.SelKey <> "" Then
+            Dim oldaddmode As Boolean = addmode
+            Dim oldseed As String = SEED
             Try
                 editorder(fndorders.SelKey)
 
 
-            Catch
+            Catch ex As Exception
+                addmode = oldaddmode
+                SEED = oldseed
+                MsgBox(ex.Message)
             End Try
         End If
 
@@ -496,7 +503,8 @@ Public Class frmorder_gmc
         SEED = Orderno
         Dim db As New rmdb
         Dim pr As New product
-        ' CLng throws on a non-numeric key. The empty Catch in Button6_Click hides that.
+        ' CLng throws on a non-numeric key. Button6_Click then restores the mode and order number
+        ' and shows the error.
         pr.seed = CLng(Orderno)
         db.INITEDITORDER(pr)
         filldg()

@@ -128,6 +128,7 @@ Public Class OrderInvoiceTests
                   Assert.False(f.rbcard.Enabled)
                   f.rbcredit.Checked = True
                   f.cmbsupplier.SelectedValue = d.Supplier
+                  Raise(f.cmbsupplier, "OnGotFocus", EventArgs.Empty)   ' the user comes back to the supplier box
                   f.Button3.PerformClick()
               End Sub)
         Dim o = Order(d)
@@ -151,6 +152,7 @@ Public Class OrderInvoiceTests
         Dim d = NewData()
         RunUi(Sub()
                   Dim f = NewOrder()
+                  f.txtcustomerid.Text = "x"   ' a letter typed in the customer box is not looked up
                   f.cmbsupplier.SelectedValue = d.Supplier
                   AddLine(f, d.ProdA, "", "0")
                   Assert.Equal("Enter Qty", f.err1.GetError(f.txtqty))
@@ -164,6 +166,11 @@ Public Class OrderInvoiceTests
                   g.cmbsupplier.SelectedValue = d.Supplier
                   g.Button3.PerformClick()
                   Assert.Equal("Enter customername", g.err1.GetError(g.cmbproductcode))
+                  ' Deleting the only line leaves a subtotal of 0.
+                  Answer = DialogResult.Yes
+                  g.dg.CurrentCell = g.dg(1, 0)
+                  Raise(g.dg, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+                  Assert.Equal(0D, CDec(g.lblsubtotal.Text))
               End Sub)
         Assert.Null(Order(d))
     End Sub
