@@ -21,18 +21,11 @@ Public Class stockitem
             MsgBox("You must enter Unit of Measurement")
             ret = False
         End If
-        If Not allnumeric(txtmininvlevel.Text) Then
+        If txtmininvlevel.Text = "" Or ExtractNumbers(txtmininvlevel.Text) <> txtmininvlevel.Text Then
             MsgBox("Minimum Inventory Level should be Numeric !")
             ret = False
         End If
         Return ret
-    End Function
-    Private Function allnumeric(ByVal s As String) As Boolean
-        If s = "" Then Return False
-        For Each c As Char In s
-            If Not Char.IsNumber(c) Then Return False
-        Next
-        Return True
     End Function
     Private Sub FILLCATEGORY()
         Dim obj As New rmdb()
