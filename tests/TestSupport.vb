@@ -31,7 +31,7 @@ Module TestSupport
             Dim dest As String = IO.Path.Combine(Application.StartupPath, bat)
             If Not IO.File.Exists(dest) Then IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, bat), dest)
         Next
-        Dim failure As Exception = Nothing
+        Dim thrown As Exception = Nothing
         Dim t As New Thread(Sub()
                                 Messages.Clear()
                                 Handlers.Clear()
@@ -49,7 +49,7 @@ Module TestSupport
                                     body()
                                     If Failure IsNot Nothing Then Throw Failure
                                 Catch ex As Exception
-                                    failure = ex
+                                    thrown = ex
                                 Finally
                                     closer.Stop()
                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -60,7 +60,7 @@ Module TestSupport
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
         t.Join()
-        If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+        If thrown IsNot Nothing Then ExceptionDispatchInfo.Capture(thrown).Throw()
     End Sub
 
     ''' <summary>Shows a form and lets it load.</summary>
