@@ -309,7 +309,8 @@ CREATE TABLE tblstockledger (
 -- Seed rows a job cannot start without
 INSERT INTO tblcompanymst (companyCode, companyName, Flag) VALUES ('1', 'My Restaurant', '0');
 INSERT INTO tbllocmst (Loccode, locname, Flag, Address1, City, CompanyCode) VALUES ('1', 'Main', '0', '', '', '1');
-INSERT INTO TBLUSERMST (USERNAME, companycode, loccode, Flag, USERPOWER, PWDSALT) VALUES ('admin', 1, 1, 0, 200, 'admin');
+-- the super user admin, password admin; PWDSALT holds it salted and hashed, as newuser stores it
+INSERT INTO TBLUSERMST (USERNAME, companycode, loccode, Flag, USERPOWER, PWDSALT) VALUES ('admin', 1, 1, 0, 200, 'yy696G2e6tH5GrjVgoYN6g==:wGW0pblpAfntqudSawWsyiPVVOPlkQc5i2YE91YHYVs=');
 INSERT INTO tblflagmst (FlagID, FlagName) VALUES (0, 'Active'), (1, 'Inactive');
 INSERT INTO tblpaymode (paymode, PaymodeName) VALUES (1, 'Cash'), (2, 'Card'), (3, 'Credit');
 INSERT INTO tblseedmst (Doctype, LastNO, Flag) VALUES ('TMP_ORD', 1, 0), ('BILL', 1, 0);

@@ -21,7 +21,7 @@ Public Class StartTests
     <Fact>
     Public Sub LoginRefusesAnEmptyFieldAWrongPasswordAndAnInactiveUser()
         Dim inactive As String = "off" & DateTime.Now.Ticks
-        Call New rmsDataSet1TableAdapters.TBLUSERMSTTableAdapter().Insert(inactive, 1, 1, 1, 100, "pw")
+        Call New rmsDataSet1TableAdapters.TBLUSERMSTTableAdapter().Insert(inactive, 1, 1, 1, 100, SaltPassword("pw"))
         RunUi(Sub()
                   Main.username = Nothing
                   Dim frm = Open(New login)

@@ -25,7 +25,10 @@ Public Class UserSettingsTests
                   f.Button1.PerformClick()
                   Assert.Equal("Record Saved Successfully !", Messages.Last())
                   Dim r = Query("select USERID, USERNAME, USERPOWER, Flag, PWDSALT, loccode from TBLUSERMST").Select("USERNAME='" & name & "'").Single()
-                  Assert.Equal({"100", "0", "pw1", "1"}, {r("USERPOWER").ToString(), r("Flag").ToString(), r("PWDSALT").ToString(), r("loccode").ToString()})
+                  Assert.Equal({"100", "0", "1"}, {r("USERPOWER").ToString(), r("Flag").ToString(), r("loccode").ToString()})
+                  ' The password is kept salted and hashed, never as typed.
+                  Assert.DoesNotContain("pw1", r("PWDSALT").ToString())
+                  Assert.True(PasswordMatches("pw1", r("PWDSALT").ToString()))
                   ' The location's users are listed; Modify loads one for the update.
                   Dim row As DataGridViewRow = f.dg.Rows.Cast(Of DataGridViewRow).Single(Function(x) CStr(x.Cells("UserName").Value) = name)
                   ClickLink(f.dg, row.Index, f.sl.Index)
@@ -36,6 +39,8 @@ Public Class UserSettingsTests
                   f.txtpwd2.Text = "pw2"
                   f.Button2.PerformClick()
                   Assert.Equal("Record Updated Successfully !", Messages.Last())
+                  Dim pwdsalt As String = Query("select USERNAME, PWDSALT from TBLUSERMST").Select("USERNAME='" & name & "'").Single()("PWDSALT").ToString()
+                  Assert.DoesNotContain("pw2", pwdsalt)
                   ' The form is ready for a new user again.
                   Assert.True(f.Button1.Enabled AndAlso Not f.txtusername.ReadOnly)
                   ' The user logs in with the new password and power.
