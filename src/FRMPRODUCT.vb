@@ -235,9 +235,9 @@ Public Class FRMPRODUCT
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
     
-         ' Only an empty quantity is rejected. Text that is not a number fails when it is
-         ' converted to Double for savetmp.
-         If txtqty.Text = "" Then
+         ' An empty quantity, or text that is not a number, is rejected before savetmp converts it
+         ' to Double.
+         If Not IsNumeric(txtqty.Text) Then
              MsgBox("You must enter Quantity")
              Exit Sub
          End If

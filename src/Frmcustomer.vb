@@ -257,6 +257,7 @@ Public Class Frmcustomer
         txtdeladdressline3.Text = ds.Tables(0).Rows(0)("Daddressline3")
         txtdelcity.Text = ds.Tables(0).Rows(0)("Dcity")
         txtdelstate.Text = ds.Tables(0).Rows(0)("Dstate")
+        txtdeldistrict.Text = ds.Tables(0).Rows(0)("Ddistrict")
         txtdelpincode.Text = ds.Tables(0).Rows(0)("Dpin")
 
         txtph1.Text = ds.Tables(0).Rows(0)("ph1")

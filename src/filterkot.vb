@@ -121,8 +121,8 @@ Public Class filterkot
                 Dim em As New product
                 Try
                     ' The invoice is keyed by the refdocno stored against this order number, not by
-                    ' the ticket number itself.
-                    em.seed = CLng(CStr(SqlHelper.ExecuteScalar(db.getConnection(), CommandType.Text, "Select refdocno from tblordermst where orderno='" + Replace(SelKey, "'", "''") + "'")))
+                    ' the ticket number itself. A ticket number that is no order's number fails here.
+                    em.seed = Long.Parse(CStr(SqlHelper.ExecuteScalar(db.getConnection(), CommandType.Text, "Select refdocno from tblordermst where orderno='" + Replace(SelKey, "'", "''") + "'")))
                     db.GenerateInvoice(em)
                     GnMsgok.status = "Invoice Generated Sucessfully!"
                     Me.Close()

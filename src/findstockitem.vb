@@ -94,9 +94,10 @@ Public Class findstockitem
                 Dim Prod As New product
 
                 ' The invoice is keyed by the order's refdocno, not SelKey itself. This lookup and
-                ' its conversion run before the Try, so their failures skip the error message.
-                Prod.seed = CLng(CStr(SqlHelper.ExecuteScalar(dbref.getConnection, CommandType.Text, "Select refdocno from tblordermst where orderno=@orderno", New SqlParameter("@orderno", SelKey))))
+                ' its conversion run inside the Try, so a key that is no order's number fails there
+                ' and shows the error message.
                 Try
+                    Prod.seed = Long.Parse(CStr(SqlHelper.ExecuteScalar(dbref.getConnection, CommandType.Text, "Select refdocno from tblordermst where orderno=@orderno", New SqlParameter("@orderno", SelKey))))
                     dbref.GenerateInvoice(Prod)
                     GnMsgok.status = "Invoice Generated Sucessfully!"
                     Me.Close()

@@ -143,10 +143,10 @@ Public Class fndkot
                 Dim rm As New rmdb
                 Dim p As New product
                 ' The order's refdocno, not the KOT number, is what goes to GenerateInvoice. This
-                ' lookup runs inside the Try, so the failure message below covers it as well as the
-                ' invoice call.
+                ' lookup runs inside the Try, so the failure message below covers it, a number that is
+                ' no order's included, as well as the invoice call.
                 Try
-                    p.seed = CStr(SqlHelper.ExecuteScalar(rm.getConnection, CommandType.Text, "Select refdocno from tblordermst where orderno=@orderno", New SqlParameter("@orderno", SelKey)))
+                    p.seed = Long.Parse(CStr(SqlHelper.ExecuteScalar(rm.getConnection, CommandType.Text, "Select refdocno from tblordermst where orderno=@orderno", New SqlParameter("@orderno", SelKey))))
                     rm.GenerateInvoice(p)
                     GnMsgok.status = "Invoice Generated Sucessfully!"
                     Me.Close()

@@ -399,7 +399,7 @@ Public Class frmorder
     Private Function validateproductline() As Boolean
         Dim x As Boolean = True
         err1.Clear()
-        If cmbproductcode.Text = "" Then
+        If cmbproductcode.Text = "" Or cmbproductcode.SelectedValue Is Nothing Then
             Me.err1.SetError(Me.cmbproductcode, "Select a Valid Product")
             x = False
         End If

@@ -346,7 +346,7 @@ Public Class frmorder_gmc
     Private Function validateproductline() As Boolean
         Dim functionreturn As Boolean = True
         err1.Clear()
-        If cmbproductcode.Text = "" Then
+        If cmbproductcode.Text = "" Or cmbproductcode.SelectedValue Is Nothing Then
             err1.SetError(cmbproductcode, "Select a Valid Product")
             functionreturn = False
         End If

@@ -371,7 +371,7 @@ Public Class kot
     Private Function validateproductline() As Boolean
         Dim result As Boolean = True
         err1.Clear()
-        If cmbproductcode.Text = "" Then
+        If cmbproductcode.Text = "" Or cmbproductcode.SelectedValue Is Nothing Then
             err1.SetError(cmbproductcode, "Select a Valid Product")
             result = False
         End If

@@ -94,6 +94,7 @@ Public Class CustomerMenuTests
                   Assert.Single(rows)
                   Assert.Equal("Mumbai", rows(0)("City"))
                   Assert.Equal("No onion", rows(0)("Remark"))
+                  Assert.Equal("Pune Dt", rows(0)("Ddistrict"))
               End Sub)
     End Sub
 
@@ -211,10 +212,12 @@ Public Class CustomerMenuTests
                   Assert.Empty(Query("select * from tblproductmst").Select("ProductName='" & prod & "'"))
                   frm.txtqty.Text = ""
                   frm.Button7.PerformClick()
+                  frm.txtqty.Text = "1O"   ' a letter O typed for a zero
+                  frm.Button7.PerformClick()
                   frm.ddstockitem.Text = Unique("NoSuchItem")
                   frm.txtqty.Text = "1"
                   frm.Button7.PerformClick()
-                  Assert.Equal({"You must enter Quantity", "Invalid Item code or Item Name"}, Messages.ToArray())
+                  Assert.Equal({"You must enter Quantity", "You must enter Quantity", "Invalid Item code or Item Name"}, Messages.ToArray())
                   Assert.Equal(0, frm.dgingre.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
               End Sub)
     End Sub
@@ -267,6 +270,19 @@ Public Class CustomerMenuTests
                   Assert.Equal(cat2, rows(0)("CategoryName"))
                   Assert.Equal(3D, CDec(rows(0)("Mininvlevel")))
                   Assert.Equal("1", CStr(rows(0)("Flag")))
+
+                  ' F12 on an item whose code is no order's number bills nothing and says so.
+                  SqlHelper.ExecuteNonQuery(New rmdb().getConnection, CommandType.Text, "insert into tblstockitemmst (Itemcode, Itemname, Flag, Mininvlevel, UOM, itemcategory) select max(Itemcode) + 1000000000, 'Salt', 0, 1, 'kg', max(itemcategory) from tblstockitemmst")
+                  Dim code As Long = CLng(Query("select max(Itemcode) from tblstockitemmst").Rows(0)(0))
+                  Dim bill As Object = Query("select Doctype, LastNO from tblseedmst").Select("Doctype='BILL'")(0)("LastNO")
+                  Answer = DialogResult.Yes
+                  WhenShown(Of findstockitem)(Sub(f)
+                                                f.dg.CurrentCell = f.dg.Rows.Cast(Of DataGridViewRow).First(Function(r) CLng(r.Cells(1).Value) = code).Cells(2)
+                                                Raise(f, "OnKeyDown", New KeyEventArgs(Keys.F12))
+                                            End Sub)
+                  frm.Button2.PerformClick()
+                  Assert.StartsWith("Invoice Generation failed", Messages.Last())
+                  Assert.Equal(bill, Query("select Doctype, LastNO from tblseedmst").Select("Doctype='BILL'")(0)("LastNO"))
               End Sub)
     End Sub
 End Class

@@ -162,6 +162,11 @@ Public Class DineInTests
                                      k.Button1.PerformClick()
                                      Assert.Equal("Enter Qty", k.err1.GetError(k.txtqty))
                                      Assert.Equal(0, k.dg.RowCount)
+                                     TypeInto(k.cmbproductcode, "no such dish")
+                                     k.txtqty.Text = "1"
+                                     k.Button1.PerformClick()
+                                     Assert.Equal("Select a Valid Product", k.err1.GetError(k.cmbproductcode))
+                                     Assert.Equal(0, k.dg.RowCount)
                                      Raise(k, "OnKeyDown", New KeyEventArgs(Keys.F10))
                                      Assert.False(k.IsDisposed)
                                  End Sub)

@@ -157,6 +157,11 @@ Public Class OrderInvoiceTests
                   AddLine(f, d.ProdA, "", "0")
                   Assert.Equal("Enter Qty", f.err1.GetError(f.txtqty))
                   Assert.Equal(0, f.dg.RowCount)
+                  TypeInto(f.cmbproductcode, "no such dish")
+                  f.txtqty.Text = "1"
+                  f.Button1.PerformClick()
+                  Assert.Equal("Select a Valid Product", f.err1.GetError(f.cmbproductcode))
+                  Assert.Equal(0, f.dg.RowCount)
                   PickCustomer(f, d)
                   f.Button3.PerformClick()
                   Assert.Equal("Add at least one product !", f.err1.GetError(f.cmbproductcode))

@@ -81,6 +81,12 @@ Module TestSupport
         target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
     End Sub
 
+    ''' <summary>Types text into an editable ComboBox: Mono's box drops the list's choice on a typed key.</summary>
+    Public Sub TypeInto(ByVal box As ComboBox, ByVal text As String)
+        box.Text = text
+        Raise(CType(GetType(ComboBox).GetField("textbox_ctrl", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box), TextBox), "OnKeyPress", New KeyPressEventArgs(text.Last()))
+    End Sub
+
     ''' <summary>Clicks the link text of a grid's cell with the mouse (a cell without text has no link to click).</summary>
     Public Sub ClickLink(ByVal grid As DataGridView, ByVal row As Integer, ByVal col As Integer)
         grid.CurrentCell = grid.Rows(row).Cells(1)   ' the row reached with the arrow keys, which scroll the grid to it
